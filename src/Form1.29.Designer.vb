@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox67 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents RadioButton101 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton102 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents TextBox47 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox18 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox79 As System.Windows.Forms.TextBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents TextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents TextBox81 As System.Windows.Forms.TextBox
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Button106 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组定位复式匹配2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button107 As System.Windows.Forms.Button
+    Friend WithEvents Button108 As System.Windows.Forms.Button
+    Friend WithEvents Button109 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox56 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox17 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox78 As System.Windows.Forms.TextBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents TextBox49 As System.Windows.Forms.TextBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Button102 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组定位复式匹配1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button103 As System.Windows.Forms.Button
+    Friend WithEvents Button104 As System.Windows.Forms.Button
+    Friend WithEvents Button105 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox21 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox69 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button160 As System.Windows.Forms.Button
+    Friend WithEvents Button161 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox50 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox112 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox113 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组两码差不进位段组 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button157 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox49 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox109 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox110 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组两码合段组 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox52 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button162 As System.Windows.Forms.Button
+    Friend WithEvents Button163 As System.Windows.Forms.Button
+    Friend WithEvents Button164 As System.Windows.Forms.Button
+    Friend WithEvents Button165 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox117 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox118 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox119 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox55 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents TextBox105 As System.Windows.Forms.TextBox
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组不定位两码1 As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn18 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents OpenFileDialog3 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents NumericUpDown66 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown67 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox48 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox45 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn87 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NumericUpDown302 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label543 As System.Windows.Forms.Label
+    Friend WithEvents dgv提取结果 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn88 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn89 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button454 As System.Windows.Forms.Button
+    Friend WithEvents Button455 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox149 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button457 As System.Windows.Forms.Button
+    Friend WithEvents Label544 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox151 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox152 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button456 As System.Windows.Forms.Button
+    Friend WithEvents Button458 As System.Windows.Forms.Button
+    Friend WithEvents Label545 As System.Windows.Forms.Label
+    Friend WithEvents Label546 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox172 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button461 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox187 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button462 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton148 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton147 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label549 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown304 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label548 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown303 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label547 As System.Windows.Forms.Label
+    Friend WithEvents Button463 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton150 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton149 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button464 As System.Windows.Forms.Button
+    Friend WithEvents Button465 As System.Windows.Forms.Button
+    Friend WithEvents Label555 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown307 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown306 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label554 As System.Windows.Forms.Label
+    Friend WithEvents Label553 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown305 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label552 As System.Windows.Forms.Label
+    Friend WithEvents Label556 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown308 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown309 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label557 As System.Windows.Forms.Label
+    Friend WithEvents Label558 As System.Windows.Forms.Label
+    Friend WithEvents Label559 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown310 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown311 As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button466 As System.Windows.Forms.Button
+    Friend WithEvents Panel43 As System.Windows.Forms.Panel
+    Friend WithEvents Button562 As System.Windows.Forms.Button
+    Friend WithEvents 个人中心ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 充值ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 付费记录ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 复制邀请码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label652 As System.Windows.Forms.Label
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents 绑定手机号ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dgv交集工具 As System.Windows.Forms.DataGridView
+    Friend WithEvents NumericUpDown369 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label668 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown368 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label667 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton170 As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown370 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label669 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox227 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents NumericUpDown12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown52 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown53 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown54 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents NumericUpDown83 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown84 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown85 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown86 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown87 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,59 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown19 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown20 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown21 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown22 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown23 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown24 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown25 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown78 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown79 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown80 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown81 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown127 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown128 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown129 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown130 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown131 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown132 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown133 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown134 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents NumericUpDown135 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown136 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown137 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown138 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown139 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown140 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown362 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown363 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label418 As System.Windows.Forms.Label
+    Friend WithEvents Label419 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown364 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown365 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown366 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label420 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown367 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label421 As System.Windows.Forms.Label
+    Friend WithEvents Label422 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown371 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label423 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown372 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button69 As System.Windows.Forms.Button
+    Friend WithEvents Button84 As System.Windows.Forms.Button
+    Friend WithEvents Button85 As System.Windows.Forms.Button
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown60 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown61 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Button86 As System.Windows.Forms.Button
+    Friend WithEvents Button87 As System.Windows.Forms.Button
+    Friend WithEvents Button88 As System.Windows.Forms.Button
+    Friend WithEvents Button89 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组不定位两码3 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn9 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents Button40 As System.Windows.Forms.Button
+    Friend WithEvents Button45 As System.Windows.Forms.Button
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown36 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown37 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents Button51 As System.Windows.Forms.Button
+    Friend WithEvents Button55 As System.Windows.Forms.Button
+    Friend WithEvents Button67 As System.Windows.Forms.Button
+End Class
