@@ -47,7 +47,7 @@ Partial Public Class Form1
     ''' Runs only when the close was not cancelled in Form1_FormClosing. The settings file name
     ''' includes 星数, so each value of it gets its own file.
     ''' </summary>
-    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         保存条件(Me, Application.StartupPath & StringResources.StringTable.GetString(63436) & 星数 & StringResources.StringTable.GetString(63442), False)
         保存数据()
         ' Placed after both saves so they finish first. Exit then ends the whole process,
@@ -59,7 +59,7 @@ Partial Public Class Form1
     ''' Choosing Cancel sets e.Cancel, which keeps the window open and skips Form1_FormClosed, so
     ''' nothing is saved. Any other answer lets the close go on.
     ''' </summary>
-    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' If showing the prompt throws, e.Cancel stays False and the form still closes and saves.
         Try
             If MsgBox(StringResources.StringTable.GetString(63460), MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then

@@ -53,7 +53,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
 #Region "选择CheckAllGridCells"
 

@@ -1,0 +1,94 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test's UI work on one STA thread, as the program itself runs, and answers the
+''' message boxes and dialogs that the program shows while a test drives it.
+''' </summary>
+Public Module 界面
+    Private ReadOnly 队列 As New BlockingCollection(Of Action)
+    Private ReadOnly 线程 As Thread = 启动线程()
+    ''' <summary>The texts of the message boxes answered during the current 运行.</summary>
+    Public ReadOnly 消息 As New List(Of String)
+    ''' <summary>Drives any other modal form (a picker dialog); Nothing closes it with Cancel.</summary>
+    Public 对话框 As Action(Of Form)
+    ''' <summary>The answer given to message boxes: OK/Yes, or Cancel/No.</summary>
+    Public 确认 As Boolean = True
+    Private 计时器 As System.Windows.Forms.Timer
+
+    Private Function 启动线程() As Thread
+        Dim t As New Thread(Sub()
+                                For Each a In 队列.GetConsumingEnumerable()
+                                    a()
+                                Next
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Runs a on the UI thread and rethrows what it throws.</summary>
+    Public Sub 运行(a As Action)
+        Dim err As ExceptionDispatchInfo = Nothing
+        Using done As New ManualResetEventSlim
+            队列.Add(Sub()
+                        Try
+                            消息.Clear()
+                            If 计时器 Is Nothing Then
+                                计时器 = New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler 计时器.Tick, AddressOf 应答
+                                计时器.Start()
+                            End If
+                            a()
+                        Catch ex As Exception
+                            err = ExceptionDispatchInfo.Capture(ex)
+                        Finally
+                            对话框 = Nothing
+                            确认 = True
+                            done.Set()
+                        End Try
+                    End Sub)
+            done.Wait()
+        End Using
+        If err IsNot Nothing Then err.Throw()
+    End Sub
+
+    ''' <summary>A fresh default instance of Form1, set up as Form1_Load sets it (4 stars), without the
+    ''' login and the timers.</summary>
+    Public Function 主窗体() As Form1
+        BRITEREL.My.MyProject.Forms.Form1 = Nothing
+        Dim f = BRITEREL.My.MyProject.Forms.Form1
+        f.RadioButton1.Checked = True
+        Return f
+    End Function
+
+    ' Ticks inside the program's modal loops: answers message boxes and hands other modal
+    ' forms to the test.
+    Private Sub 应答(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not f.Modal Then Continue For
+            If f.GetType.Name = "MessageBoxForm" Then
+                消息.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                f.DialogResult = 答(f, 确认)
+            ElseIf 对话框 IsNot Nothing Then
+                Dim d = 对话框 : 对话框 = Nothing
+                d(f)
+            Else
+                f.DialogResult = DialogResult.Cancel
+            End If
+        Next
+    End Sub
+
+    ' Mono's message box keeps its buttons kind in msgbox_buttons.
+    Private Function 答(f As Form, 是 As Boolean) As DialogResult
+        Dim k = CType(f.GetType.GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MessageBoxButtons)
+        Dim 是否 = k = MessageBoxButtons.YesNo OrElse k = MessageBoxButtons.YesNoCancel
+        If 是 Then Return If(是否, DialogResult.Yes, DialogResult.OK)
+        Return If(是否, DialogResult.No, DialogResult.Cancel)
+    End Function
+End Module
