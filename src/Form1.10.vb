@@ -136,7 +136,7 @@ Partial Public Class Form1
 
 #Region "解测评条件模块"
 
-    Private Sub Button56_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button56_Click(sender As System.Object, e As System.EventArgs) Handles Button56.Click
         Dim 望 As Integer, 望3 As Integer
         Dim js As New List(Of String())
         Dim js1 As New List(Of String())
@@ -190,7 +190,7 @@ Partial Public Class Form1
         TextBox123.Text = p.Length.ToString
     End Sub
 
-    Private Sub Button78_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button78_Click(sender As System.Object, e As System.EventArgs) Handles Button78.Click
         Dim ss() As String
         ss = TextBox29.Text.Split(New String() {","}, StringSplitOptions.RemoveEmptyEntries)
         ss = 转直(ss).ToArray
@@ -198,7 +198,7 @@ Partial Public Class Form1
         TextBox123.Text = ss.Length.ToString
     End Sub
 
-    Private Sub Button82_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button82_Click(sender As System.Object, e As System.EventArgs) Handles Button82.Click
         Dim ss() As String
         ss = TextBox29.Text.Split(New String() {","}, StringSplitOptions.RemoveEmptyEntries)
         ss = 转组(ss).ToArray
@@ -285,7 +285,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-    Private Sub dgv过滤记录_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgv过滤记录_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv过滤记录.CellDoubleClick
         ' RowIndex -1 is the header row. The row Tag must hold a valid tab index.
         If e.RowIndex <= -1 OrElse dgv过滤记录.Item(0, e.RowIndex).Value.ToString = StringResources.StringTable.GetString(65222) Then Exit Sub
         TabControl2.SelectedIndex = dgv过滤记录.CurrentRow.Tag

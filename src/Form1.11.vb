@@ -29,7 +29,7 @@ Partial Public Class Form1
     Private Sub CheckBox43_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox43.CheckedChanged, CheckBox145.CheckedChanged
         Me.Button155.PerformClick()
     End Sub
-    Private Sub dgv过滤记录_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub dgv过滤记录_SelectionChanged(sender As Object, e As EventArgs) Handles dgv过滤记录.SelectionChanged
         ' Selection is cleared as soon as it changes, so this grid never shows a selection.
         Me.dgv过滤记录.ClearSelection()
     End Sub
@@ -313,7 +313,7 @@ Partial Public Class Form1
         ' Cookies are reset so each request starts without state from earlier calls.
         cookies = ""
         Dim name2 As String = "gameName=" + name + "&guizeName=zhi&theFlg=" + xing.ToString
-        Dim gethtml As String = getandpost.GetTheMsg(New Uri("http://203.0.113.10/KJServer/ShowTheData_KuaiKal"), cookies, New Uri("http://203.0.113.10/KJServer/ShowTheData_KuaiKal?" + name2))
+        Dim gethtml As String = getandpost.GetTheMsg(New Uri(UpdateHelper.服务器地址 & "/KJServer/ShowTheData_KuaiKal"), cookies, New Uri(UpdateHelper.服务器地址 & "/KJServer/ShowTheData_KuaiKal?" + name2))
         gethtml = Regex.Unescape(gethtml)
         ' Unescaping twice also resolves escapes nested one level deep.
         gethtml = Regex.Unescape(gethtml)

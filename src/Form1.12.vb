@@ -340,7 +340,7 @@ Partial Public Class Form1
         Process.Start("https://www.bilibili.com/video/BV1Ab411c7Ex")
     End Sub
 
-    Private Sub Button419_Click(sender As Object, e As EventArgs) Handles Button419.Click, Button69.Click, Button39.Click
+    Private Sub Button419_Click(sender As Object, e As EventArgs) Handles Button419.Click, Button69.Click, Button39.Click, Button423.Click, Button424.Click, Button425.Click, Button426.Click, Button427.Click, Button428.Click, Button429.Click, Button430.Click, Button432.Click, Button433.Click
         Dim 按钮 = CType(sender, Button)
         Dim gbx = CType(按钮.Parent, GroupBox)
         Dim 用DGV = CType(找控件(gbx, "dgv02"), DataGridView)

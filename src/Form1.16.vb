@@ -279,7 +279,7 @@ Partial Public Class Form1
         TabControl2.SelectedTab = TabPage3
     End Sub
 
-    Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs) Handles TextBox41.TextChanged
         Button83.PerformClick()
     End Sub
 

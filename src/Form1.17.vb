@@ -17,7 +17,7 @@ Partial Public Class Form1
     Private Sub Button436_Click(sender As Object, e As EventArgs) Handles Button436.Click
         '导入大底走势通过粘贴文本
         Dim dgv As DataGridView
-        dgv = 找控件(CType(CType(sender, Button).Parent, GroupBox), "大底走势导入")
+        dgv = 找控件(CType(CType(sender, Button).Parent, GroupBox), "DataGridView")
         With dgv
             Dim tmp = My.Computer.Clipboard.GetText()
             Dim strs = 返回数字数组(True, tmp, False)
@@ -39,8 +39,8 @@ Partial Public Class Form1
         Button435.Click, Button437.Click, Button438.Click, Button439.Click, Button440.Click
         '导入对比通过粘贴文本
         Dim group = CType(CType(sender, Button).Parent, GroupBox)
-        Dim dgv As DataGridView = 找控件(group, "大底走势导入")
-        Dim 待对比 As ComboBox = CType(找控件组(CType(group, Control), "cmb待对比")(0), System.Windows.Forms.ComboBox)
+        Dim dgv As DataGridView = 找控件(group, "DataGridView")
+        Dim 待对比 As ComboBox = CType(找控件组(CType(group, Control), "ComboBox")(0), System.Windows.Forms.ComboBox)
         With dgv
             Dim tmp = My.Computer.Clipboard.GetText()
             Dim strs = 返回数字数组(True, tmp, "对比组")

@@ -152,7 +152,7 @@ Partial Public Class Form1
             e.Effect = DragDropEffects.All
         End If
     End Sub
-    Private Sub Button584_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button584.Click
+    Private Sub Button584_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button584.Click, Button202.Click
         dgv奖号.Rows.Clear()
     End Sub
     Private Sub dgv大底走势导入_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles dgv大底走势导入.DragEnter

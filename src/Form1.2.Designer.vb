@@ -610,6 +610,7 @@ Partial Class Form1
         Me.Label439 = New System.Windows.Forms.Label()
         Me.Button449 = New System.Windows.Forms.Button()
         Me.GroupBox134 = New System.Windows.Forms.GroupBox()
+        Me.数据尾部 = New System.Windows.Forms.TextBox()
         Me.TextBox147 = New System.Windows.Forms.TextBox()
         Me.Label534 = New System.Windows.Forms.Label()
         Me.CheckBox147 = New System.Windows.Forms.CheckBox()

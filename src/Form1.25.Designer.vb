@@ -765,12 +765,20 @@ Partial Class Form1
         Me.GroupBox134.Controls.Add(Me.TextBox143)
         Me.GroupBox134.Controls.Add(Me.Label536)
         Me.GroupBox134.Controls.Add(Me.Label537)
+        Me.GroupBox134.Controls.Add(Me.数据尾部)
         Me.GroupBox134.Location = New System.Drawing.Point(237, 3)
         Me.GroupBox134.Name = "GroupBox134"
         Me.GroupBox134.Size = New System.Drawing.Size(584, 137)
         Me.GroupBox134.TabIndex = 2
         Me.GroupBox134.TabStop = False
         Me.GroupBox134.Text = "組排列"
+        '
+        '数据尾部
+        '
+        Me.数据尾部.Location = New System.Drawing.Point(391, 19)
+        Me.数据尾部.Name = "数据尾部"
+        Me.数据尾部.Size = New System.Drawing.Size(79, 21)
+        Me.数据尾部.TabIndex = 77
         '
         'TextBox147
         '

@@ -14,7 +14,7 @@ Partial Public Class Form1
         Dim DataGridViewCellStyle17 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle20 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.CheckBox24.Location = New System.Drawing.Point(577, 6)
-        Me.CheckBox24.Name = ""
+        Me.CheckBox24.Name = "CheckBox24"
         Me.CheckBox24.Size = New System.Drawing.Size(228, 16)
         Me.CheckBox24.TabIndex = 55
         Me.CheckBox24.Text = "        只显示当期小数比例最高的小数主球"
@@ -23,7 +23,7 @@ Partial Public Class Form1
         'Button99
         '
         Me.Button99.Location = New System.Drawing.Point(80, 538)
-        Me.Button99.Name = ""
+        Me.Button99.Name = "Button99"
         Me.Button99.Size = New System.Drawing.Size(89, 23)
         Me.Button99.TabIndex = 54
         Me.Button99.Text = "导出选中球"
@@ -33,7 +33,7 @@ Partial Public Class Form1
         '
         Me.Label549.AutoSize = True
         Me.Label549.Location = New System.Drawing.Point(769, 315)
-        Me.Label549.Name = ""
+        Me.Label549.Name = "Label549"
         Me.Label549.Size = New System.Drawing.Size(53, 12)
         Me.Label549.TabIndex = 53
         Me.Label549.Text = "次数限制"
@@ -42,7 +42,7 @@ Partial Public Class Form1
         '
         Me.NumericUpDown304.Location = New System.Drawing.Point(714, 311)
         Me.NumericUpDown304.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
-        Me.NumericUpDown304.Name = ""
+        Me.NumericUpDown304.Name = "NumericUpDown304"
         Me.NumericUpDown304.Size = New System.Drawing.Size(55, 21)
         Me.NumericUpDown304.TabIndex = 52
         '
@@ -50,7 +50,7 @@ Partial Public Class Form1
         '
         Me.Label548.AutoSize = True
         Me.Label548.Location = New System.Drawing.Point(703, 315)
-        Me.Label548.Name = ""
+        Me.Label548.Name = "Label548"
         Me.Label548.Size = New System.Drawing.Size(11, 12)
         Me.Label548.TabIndex = 51
         Me.Label548.Text = "~"
@@ -59,7 +59,7 @@ Partial Public Class Form1
         '
         Me.NumericUpDown303.Location = New System.Drawing.Point(648, 311)
         Me.NumericUpDown303.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
-        Me.NumericUpDown303.Name = ""
+        Me.NumericUpDown303.Name = "NumericUpDown303"
         Me.NumericUpDown303.Size = New System.Drawing.Size(55, 21)
         Me.NumericUpDown303.TabIndex = 50
         '
@@ -67,7 +67,7 @@ Partial Public Class Form1
         '
         Me.Label547.AutoSize = True
         Me.Label547.Location = New System.Drawing.Point(607, 315)
-        Me.Label547.Name = ""
+        Me.Label547.Name = "Label547"
         Me.Label547.Size = New System.Drawing.Size(41, 12)
         Me.Label547.TabIndex = 49
         Me.Label547.Text = "断次:"
@@ -76,7 +76,7 @@ Partial Public Class Form1
         '
         Me.CheckBox187.AutoSize = True
         Me.CheckBox187.Location = New System.Drawing.Point(751, 350)
-        Me.CheckBox187.Name = ""
+        Me.CheckBox187.Name = "CheckBox187"
         Me.CheckBox187.Size = New System.Drawing.Size(84, 16)
         Me.CheckBox187.TabIndex = 48
         Me.CheckBox187.Text = "不显示数字"
@@ -85,7 +85,7 @@ Partial Public Class Form1
         'Button462
         '
         Me.Button462.Location = New System.Drawing.Point(749, 373)
-        Me.Button462.Name = ""
+        Me.Button462.Name = "Button462"
         Me.Button462.Size = New System.Drawing.Size(89, 23)
         Me.Button462.TabIndex = 47
         Me.Button462.Text = "数据分析"
@@ -95,7 +95,7 @@ Partial Public Class Form1
         '
         Me.CheckBox172.AutoSize = True
         Me.CheckBox172.Location = New System.Drawing.Point(339, 350)
-        Me.CheckBox172.Name = ""
+        Me.CheckBox172.Name = "CheckBox172"
         Me.CheckBox172.Size = New System.Drawing.Size(84, 16)
         Me.CheckBox172.TabIndex = 46
         Me.CheckBox172.Text = "不显示数字"
@@ -104,7 +104,7 @@ Partial Public Class Form1
         'Button461
         '
         Me.Button461.Location = New System.Drawing.Point(339, 372)
-        Me.Button461.Name = ""
+        Me.Button461.Name = "Button461"
         Me.Button461.Size = New System.Drawing.Size(89, 23)
         Me.Button461.TabIndex = 45
         Me.Button461.Text = "数据分析"
@@ -114,7 +114,7 @@ Partial Public Class Form1
         '
         Me.Label546.AutoSize = True
         Me.Label546.Location = New System.Drawing.Point(343, 509)
-        Me.Label546.Name = ""
+        Me.Label546.Name = "Label546"
         Me.Label546.Size = New System.Drawing.Size(47, 24)
         Me.Label546.TabIndex = 44
         Me.Label546.Text = "导出至Access数据库文件中"
@@ -122,7 +122,7 @@ Partial Public Class Form1
         'Button450
         '
         Me.Button450.Location = New System.Drawing.Point(339, 401)
-        Me.Button450.Name = ""
+        Me.Button450.Name = "Button450"
         Me.Button450.Size = New System.Drawing.Size(89, 23)
         Me.Button450.TabIndex = 43
         Me.Button450.Text = "导出"
@@ -132,7 +132,7 @@ Partial Public Class Form1
         '
         Me.CheckBox144.AutoSize = True
         Me.CheckBox144.Location = New System.Drawing.Point(649, 27)
-        Me.CheckBox144.Name = ""
+        Me.CheckBox144.Name = "CheckBox144"
         Me.CheckBox144.Size = New System.Drawing.Size(72, 16)
         Me.CheckBox144.TabIndex = 42
         Me.CheckBox144.Text = "自动复制"
@@ -142,7 +142,7 @@ Partial Public Class Form1
         '
         Me.TextBox94.Location = New System.Drawing.Point(339, 455)
         Me.TextBox94.MaxLength = 3
-        Me.TextBox94.Name = ""
+        Me.TextBox94.Name = "TextBox94"
         Me.TextBox94.Size = New System.Drawing.Size(69, 21)
         Me.TextBox94.TabIndex = 41
         '
@@ -151,7 +151,7 @@ Partial Public Class Form1
         Me.Label212.AutoSize = True
         Me.Label212.Font = New System.Drawing.Font("苹方-简", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Label212.Location = New System.Drawing.Point(343, 443)
-        Me.Label212.Name = ""
+        Me.Label212.Name = "Label212"
         Me.Label212.Size = New System.Drawing.Size(53, 12)
         Me.Label212.TabIndex = 40
         Me.Label212.Text = "标题前缀"
@@ -159,7 +159,7 @@ Partial Public Class Form1
         'Button58
         '
         Me.Button58.Location = New System.Drawing.Point(339, 476)
-        Me.Button58.Name = ""
+        Me.Button58.Name = "Button58"
         Me.Button58.Size = New System.Drawing.Size(89, 33)
         Me.Button58.TabIndex = 39
         Me.Button58.Text = "生成数据文件"
@@ -170,7 +170,7 @@ Partial Public Class Form1
         Me.TextBox46.BackColor = System.Drawing.Color.LightYellow
         Me.TextBox46.Location = New System.Drawing.Point(575, 64)
         Me.TextBox46.Multiline = True
-        Me.TextBox46.Name = ""
+        Me.TextBox46.Name = "TextBox46"
         Me.TextBox46.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox46.Size = New System.Drawing.Size(263, 231)
         Me.TextBox46.TabIndex = 0
@@ -179,7 +179,7 @@ Partial Public Class Form1
         '
         Me.GroupBox3.Controls.Add(Me.TextBox51)
         Me.GroupBox3.Location = New System.Drawing.Point(434, 345)
-        Me.GroupBox3.Name = ""
+        Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(314, 188)
         Me.GroupBox3.TabIndex = 23
         Me.GroupBox3.TabStop = False
@@ -191,7 +191,7 @@ Partial Public Class Form1
         Me.TextBox51.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TextBox51.Location = New System.Drawing.Point(3, 17)
         Me.TextBox51.Multiline = True
-        Me.TextBox51.Name = ""
+        Me.TextBox51.Name = "TextBox51"
         Me.TextBox51.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox51.Size = New System.Drawing.Size(308, 168)
         Me.TextBox51.TabIndex = 0
@@ -200,7 +200,7 @@ Partial Public Class Form1
         '
         Me.CheckBox58.AutoSize = True
         Me.CheckBox58.Location = New System.Drawing.Point(577, 27)
-        Me.CheckBox58.Name = ""
+        Me.CheckBox58.Name = "CheckBox58"
         Me.CheckBox58.Size = New System.Drawing.Size(72, 16)
         Me.CheckBox58.TabIndex = 22
         Me.CheckBox58.Text = "自动复制"
@@ -209,7 +209,7 @@ Partial Public Class Form1
         'Button114
         '
         Me.Button114.Location = New System.Drawing.Point(515, 310)
-        Me.Button114.Name = ""
+        Me.Button114.Name = "Button114"
         Me.Button114.Size = New System.Drawing.Size(75, 23)
         Me.Button114.TabIndex = 20
         Me.Button114.Text = "全未出"
@@ -218,7 +218,7 @@ Partial Public Class Form1
         'Button115
         '
         Me.Button115.Location = New System.Drawing.Point(434, 310)
-        Me.Button115.Name = ""
+        Me.Button115.Name = "Button115"
         Me.Button115.Size = New System.Drawing.Size(75, 23)
         Me.Button115.TabIndex = 19
         Me.Button115.Text = "全已出"
@@ -227,7 +227,7 @@ Partial Public Class Form1
         'Button112
         '
         Me.Button112.Location = New System.Drawing.Point(256, 310)
-        Me.Button112.Name = ""
+        Me.Button112.Name = "Button112"
         Me.Button112.Size = New System.Drawing.Size(75, 23)
         Me.Button112.TabIndex = 18
         Me.Button112.Text = "全未出"
@@ -236,7 +236,7 @@ Partial Public Class Form1
         'Button113
         '
         Me.Button113.Location = New System.Drawing.Point(175, 310)
-        Me.Button113.Name = ""
+        Me.Button113.Name = "Button113"
         Me.Button113.Size = New System.Drawing.Size(75, 23)
         Me.Button113.TabIndex = 17
         Me.Button113.Text = "全已出"
@@ -245,7 +245,7 @@ Partial Public Class Form1
         'Button111
         '
         Me.Button111.Location = New System.Drawing.Point(94, 310)
-        Me.Button111.Name = ""
+        Me.Button111.Name = "Button111"
         Me.Button111.Size = New System.Drawing.Size(75, 23)
         Me.Button111.TabIndex = 16
         Me.Button111.Text = "全选"
@@ -254,7 +254,7 @@ Partial Public Class Form1
         'Button110
         '
         Me.Button110.Location = New System.Drawing.Point(13, 310)
-        Me.Button110.Name = ""
+        Me.Button110.Name = "Button110"
         Me.Button110.Size = New System.Drawing.Size(75, 23)
         Me.Button110.TabIndex = 15
         Me.Button110.Text = "反选"
@@ -264,7 +264,7 @@ Partial Public Class Form1
         '
         Me.GroupBox4.Controls.Add(Me.TextBox50)
         Me.GroupBox4.Location = New System.Drawing.Point(10, 345)
-        Me.GroupBox4.Name = ""
+        Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(323, 188)
         Me.GroupBox4.TabIndex = 4
         Me.GroupBox4.TabStop = False
@@ -276,7 +276,7 @@ Partial Public Class Form1
         Me.TextBox50.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TextBox50.Location = New System.Drawing.Point(3, 17)
         Me.TextBox50.Multiline = True
-        Me.TextBox50.Name = ""
+        Me.TextBox50.Name = "TextBox50"
         Me.TextBox50.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox50.Size = New System.Drawing.Size(317, 168)
         Me.TextBox50.TabIndex = 0
@@ -285,7 +285,7 @@ Partial Public Class Form1
         '
         Me.GroupBox6.Controls.Add(Me.dgv过滤记录)
         Me.GroupBox6.Location = New System.Drawing.Point(7, 6)
-        Me.GroupBox6.Name = ""
+        Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(562, 289)
         Me.GroupBox6.TabIndex = 8
         Me.GroupBox6.TabStop = False
@@ -312,7 +312,7 @@ Partial Public Class Form1
         Me.dgv过滤记录.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgv过滤记录.EnableHeadersVisualStyles = False
         Me.dgv过滤记录.Location = New System.Drawing.Point(3, 17)
-        Me.dgv过滤记录.Name = ""
+        Me.dgv过滤记录.Name = "dgv过滤记录"
         Me.dgv过滤记录.ReadOnly = True
         Me.dgv过滤记录.RowHeadersVisible = False
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -327,7 +327,7 @@ Partial Public Class Form1
         '
         Me.Column13.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         Me.Column13.HeaderText = "序号"
-        Me.Column13.Name = ""
+        Me.Column13.Name = "Column13"
         Me.Column13.ReadOnly = True
         Me.Column13.Width = 40
         '
@@ -354,7 +354,7 @@ Partial Public Class Form1
         Me.Column5.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         Me.Column5.FillWeight = 36.22102!
         Me.Column5.HeaderText = "频次"
-        Me.Column5.Name = ""
+        Me.Column5.Name = "Column5"
         Me.Column5.ReadOnly = True
         Me.Column5.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column5.Width = 20
@@ -391,7 +391,7 @@ Partial Public Class Form1
         Me.TabPage40.Controls.Add(Me.Button580)
         Me.TabPage40.Controls.Add(Me.GroupBox164)
         Me.TabPage40.Location = New System.Drawing.Point(4, 49)
-        Me.TabPage40.Name = ""
+        Me.TabPage40.Name = "TabPage40"
         Me.TabPage40.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage40.Size = New System.Drawing.Size(844, 577)
         Me.TabPage40.TabIndex = 25
@@ -403,7 +403,7 @@ Partial Public Class Form1
         Me.NumericUpDown373.Location = New System.Drawing.Point(328, 236)
         Me.NumericUpDown373.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.NumericUpDown373.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.NumericUpDown373.Name = ""
+        Me.NumericUpDown373.Name = "NumericUpDown373"
         Me.NumericUpDown373.Size = New System.Drawing.Size(54, 21)
         Me.NumericUpDown373.TabIndex = 102
         Me.NumericUpDown373.Value = New Decimal(New Integer() {1, 0, 0, 0})
@@ -412,7 +412,7 @@ Partial Public Class Form1
         '
         Me.Label675.AutoSize = True
         Me.Label675.Location = New System.Drawing.Point(317, 240)
-        Me.Label675.Name = ""
+        Me.Label675.Name = "Label675"
         Me.Label675.Size = New System.Drawing.Size(11, 12)
         Me.Label675.TabIndex = 101
         Me.Label675.Text = "~"
@@ -422,7 +422,7 @@ Partial Public Class Form1
         Me.NumericUpDown374.Location = New System.Drawing.Point(263, 236)
         Me.NumericUpDown374.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.NumericUpDown374.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.NumericUpDown374.Name = ""
+        Me.NumericUpDown374.Name = "NumericUpDown374"
         Me.NumericUpDown374.Size = New System.Drawing.Size(54, 21)
         Me.NumericUpDown374.TabIndex = 100
         Me.NumericUpDown374.Value = New Decimal(New Integer() {1, 0, 0, 0})
@@ -430,7 +430,7 @@ Partial Public Class Form1
         'Button146
         '
         Me.Button146.Location = New System.Drawing.Point(388, 236)
-        Me.Button146.Name = ""
+        Me.Button146.Name = "Button146"
         Me.Button146.Size = New System.Drawing.Size(61, 21)
         Me.Button146.TabIndex = 99
         Me.Button146.Text = "分析"
@@ -439,7 +439,7 @@ Partial Public Class Form1
         'Button583
         '
         Me.Button583.Location = New System.Drawing.Point(777, 57)
-        Me.Button583.Name = ""
+        Me.Button583.Name = "Button583"
         Me.Button583.Size = New System.Drawing.Size(61, 28)
         Me.Button583.TabIndex = 88
         Me.Button583.Text = "分析"
@@ -449,7 +449,7 @@ Partial Public Class Form1
         '
         Me.Button581.ForeColor = System.Drawing.Color.Blue
         Me.Button581.Location = New System.Drawing.Point(726, 217)
-        Me.Button581.Name = ""
+        Me.Button581.Name = "Button581"
         Me.Button581.Size = New System.Drawing.Size(105, 28)
         Me.Button581.TabIndex = 87
         Me.Button581.Text = "下期预测"
@@ -459,7 +459,7 @@ Partial Public Class Form1
         '
         Me.RadioButton172.AutoSize = True
         Me.RadioButton172.Location = New System.Drawing.Point(783, 201)
-        Me.RadioButton172.Name = ""
+        Me.RadioButton172.Name = "RadioButton172"
         Me.RadioButton172.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton172.TabIndex = 86
         Me.RadioButton172.Text = "个数"
@@ -470,7 +470,7 @@ Partial Public Class Form1
         Me.RadioButton171.AutoSize = True
         Me.RadioButton171.Checked = True
         Me.RadioButton171.Location = New System.Drawing.Point(730, 201)
-        Me.RadioButton171.Name = ""
+        Me.RadioButton171.Name = "RadioButton171"
         Me.RadioButton171.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton171.TabIndex = 85
         Me.RadioButton171.TabStop = True
@@ -481,7 +481,7 @@ Partial Public Class Form1
         '
         Me.Label673.AutoSize = True
         Me.Label673.Location = New System.Drawing.Point(746, 160)
-        Me.Label673.Name = ""
+        Me.Label673.Name = "Label673"
         Me.Label673.Size = New System.Drawing.Size(53, 12)
         Me.Label673.TabIndex = 84
         Me.Label673.Text = "统计方式"
@@ -491,7 +491,7 @@ Partial Public Class Form1
         Me.ComboBox103.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox103.FormattingEnabled = True
         Me.ComboBox103.Location = New System.Drawing.Point(726, 175)
-        Me.ComboBox103.Name = ""
+        Me.ComboBox103.Name = "ComboBox103"
         Me.ComboBox103.Size = New System.Drawing.Size(102, 20)
         Me.ComboBox103.TabIndex = 83
         '
@@ -499,7 +499,7 @@ Partial Public Class Form1
         '
         Me.CheckBox237.AutoSize = True
         Me.CheckBox237.Location = New System.Drawing.Point(727, 249)
-        Me.CheckBox237.Name = ""
+        Me.CheckBox237.Name = "CheckBox237"
         Me.CheckBox237.Size = New System.Drawing.Size(108, 16)
         Me.CheckBox237.TabIndex = 81
         Me.CheckBox237.Text = "是否显示大底"
@@ -508,7 +508,7 @@ Partial Public Class Form1
         'Button582
         '
         Me.Button582.Location = New System.Drawing.Point(714, 91)
-        Me.Button582.Name = ""
+        Me.Button582.Name = "Button582"
         Me.Button582.Size = New System.Drawing.Size(124, 39)
         Me.Button582.TabIndex = 65
         Me.Button582.Text = "追加大底走势"
@@ -519,7 +519,7 @@ Partial Public Class Form1
         Me.NumericUpDown大底走势统计期数.Location = New System.Drawing.Point(777, 136)
         Me.NumericUpDown大底走势统计期数.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.NumericUpDown大底走势统计期数.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
-        Me.NumericUpDown大底走势统计期数.Name = ""
+        Me.NumericUpDown大底走势统计期数.Name = "NumericUpDown大底走势统计期数"
         Me.NumericUpDown大底走势统计期数.Size = New System.Drawing.Size(54, 21)
         Me.NumericUpDown大底走势统计期数.TabIndex = 57
         Me.NumericUpDown大底走势统计期数.Value = New Decimal(New Integer() {10, 0, 0, 0})
@@ -528,7 +528,7 @@ Partial Public Class Form1
         '
         Me.Label670.AutoSize = True
         Me.Label670.Location = New System.Drawing.Point(724, 140)
-        Me.Label670.Name = ""
+        Me.Label670.Name = "Label670"
         Me.Label670.Size = New System.Drawing.Size(53, 12)
         Me.Label670.TabIndex = 56
         Me.Label670.Text = "统计期数"
@@ -537,7 +537,7 @@ Partial Public Class Form1
         '
         Me.GroupBox165.Controls.Add(Me.dgv大底走势)
         Me.GroupBox165.Location = New System.Drawing.Point(6, 263)
-        Me.GroupBox165.Name = ""
+        Me.GroupBox165.Name = "GroupBox165"
         Me.GroupBox165.Size = New System.Drawing.Size(832, 282)
         Me.GroupBox165.TabIndex = 52
         Me.GroupBox165.TabStop = False
@@ -561,7 +561,7 @@ Partial Public Class Form1
         Me.dgv大底走势.DefaultCellStyle = DataGridViewCellStyle17
         Me.dgv大底走势.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgv大底走势.Location = New System.Drawing.Point(3, 17)
-        Me.dgv大底走势.Name = ""
+        Me.dgv大底走势.Name = "dgv大底走势"
         Me.dgv大底走势.ReadOnly = True
         Me.dgv大底走势.RowHeadersVisible = False
         Me.dgv大底走势.RowTemplate.Height = 18
@@ -572,7 +572,7 @@ Partial Public Class Form1
         'Button578
         '
         Me.Button578.Location = New System.Drawing.Point(714, 57)
-        Me.Button578.Name = ""
+        Me.Button578.Name = "Button578"
         Me.Button578.Size = New System.Drawing.Size(61, 28)
         Me.Button578.TabIndex = 51
         Me.Button578.Text = "清空"
@@ -581,7 +581,7 @@ Partial Public Class Form1
         'Button579
         '
         Me.Button579.Location = New System.Drawing.Point(777, 22)
-        Me.Button579.Name = ""
+        Me.Button579.Name = "Button579"
         Me.Button579.Size = New System.Drawing.Size(61, 28)
         Me.Button579.TabIndex = 50
         Me.Button579.Text = "上移"
@@ -590,7 +590,7 @@ Partial Public Class Form1
         'Button580
         '
         Me.Button580.Location = New System.Drawing.Point(714, 22)
-        Me.Button580.Name = ""
+        Me.Button580.Name = "Button580"
         Me.Button580.Size = New System.Drawing.Size(61, 28)
         Me.Button580.TabIndex = 49
         Me.Button580.Text = "下移"
@@ -600,7 +600,7 @@ Partial Public Class Form1
         '
         Me.GroupBox164.Controls.Add(Me.dgv大底走势导入)
         Me.GroupBox164.Location = New System.Drawing.Point(6, 6)
-        Me.GroupBox164.Name = ""
+        Me.GroupBox164.Name = "GroupBox164"
         Me.GroupBox164.Size = New System.Drawing.Size(702, 224)
         Me.GroupBox164.TabIndex = 48
         Me.GroupBox164.TabStop = False
@@ -625,7 +625,7 @@ Partial Public Class Form1
         Me.dgv大底走势导入.DefaultCellStyle = DataGridViewCellStyle20
         Me.dgv大底走势导入.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgv大底走势导入.Location = New System.Drawing.Point(3, 17)
-        Me.dgv大底走势导入.Name = ""
+        Me.dgv大底走势导入.Name = "dgv大底走势导入"
         Me.dgv大底走势导入.RowHeadersVisible = False
         Me.dgv大底走势导入.RowTemplate.Height = 18
         Me.dgv大底走势导入.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
@@ -668,36 +668,36 @@ Partial Public Class Form1
         'Column34
         '
         Me.Column34.HeaderText = "1"
-        Me.Column34.Name = ""
+        Me.Column34.Name = "Column34"
         Me.Column34.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column36
         '
         Me.Column36.HeaderText = "2"
-        Me.Column36.Name = ""
+        Me.Column36.Name = "Column36"
         Me.Column36.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column37
         '
         Me.Column37.HeaderText = "3"
-        Me.Column37.Name = ""
+        Me.Column37.Name = "Column37"
         Me.Column37.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column38
         '
         Me.Column38.HeaderText = "4"
-        Me.Column38.Name = ""
+        Me.Column38.Name = "Column38"
         Me.Column38.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column40
         '
         Me.Column40.HeaderText = "5"
-        Me.Column40.Name = ""
+        Me.Column40.Name = "Column40"
         '
         'Column39
         '
         Me.Column39.HeaderText = "6"
-        Me.Column39.Name = ""
+        Me.Column39.Name = "Column39"
         Me.Column39.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'OpenFileDialog1
@@ -720,7 +720,7 @@ Partial Public Class Form1
         '
         Me.CheckBox66.AutoSize = True
         Me.CheckBox66.Location = New System.Drawing.Point(888, 484)
-        Me.CheckBox66.Name = ""
+        Me.CheckBox66.Name = "CheckBox66"
         Me.CheckBox66.Size = New System.Drawing.Size(102, 16)
         Me.CheckBox66.TabIndex = 27
         Me.CheckBox66.Text = "显示至第一个"
@@ -730,7 +730,7 @@ Partial Public Class Form1
         '
         Me.CheckBox67.AutoSize = True
         Me.CheckBox67.Location = New System.Drawing.Point(888, 510)
-        Me.CheckBox67.Name = ""
+        Me.CheckBox67.Name = "CheckBox67"
         Me.CheckBox67.Size = New System.Drawing.Size(108, 16)
         Me.CheckBox67.TabIndex = 28
         Me.CheckBox67.Text = "显示至最后一个"
@@ -741,7 +741,7 @@ Partial Public Class Form1
         Me.RadioButton101.AutoSize = True
         Me.RadioButton101.Checked = True
         Me.RadioButton101.Location = New System.Drawing.Point(3, 3)
-        Me.RadioButton101.Name = ""
+        Me.RadioButton101.Name = "RadioButton101"
         Me.RadioButton101.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton101.TabIndex = 29
         Me.RadioButton101.TabStop = True
@@ -752,7 +752,7 @@ Partial Public Class Form1
         '
         Me.RadioButton102.AutoSize = True
         Me.RadioButton102.Location = New System.Drawing.Point(50, 3)
-        Me.RadioButton102.Name = ""
+        Me.RadioButton102.Name = "RadioButton102"
         Me.RadioButton102.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton102.TabIndex = 30
         Me.RadioButton102.Text = "个数"
@@ -763,7 +763,7 @@ Partial Public Class Form1
         Me.Panel15.Controls.Add(Me.RadioButton101)
         Me.Panel15.Controls.Add(Me.RadioButton102)
         Me.Panel15.Location = New System.Drawing.Point(872, 108)
-        Me.Panel15.Name = ""
+        Me.Panel15.Name = "Panel15"
         Me.Panel15.Size = New System.Drawing.Size(108, 21)
         Me.Panel15.TabIndex = 31
         '
@@ -772,7 +772,7 @@ Partial Public Class Form1
         Me.Label58.AutoSize = True
         Me.Label58.Font = New System.Drawing.Font("苹方-简", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Label58.Location = New System.Drawing.Point(60, 31)
-        Me.Label58.Name = ""
+        Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(11, 12)
         Me.Label58.TabIndex = 32
         Me.Label58.Text = "~"
@@ -781,7 +781,7 @@ Partial Public Class Form1
         '
         Me.Label71.AutoSize = True
         Me.Label71.Location = New System.Drawing.Point(900, 593)
-        Me.Label71.Name = ""
+        Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(29, 12)
         Me.Label71.TabIndex = 35
         Me.Label71.Text = "频次"
@@ -789,7 +789,7 @@ Partial Public Class Form1
         'TextBox47
         '
         Me.TextBox47.Location = New System.Drawing.Point(929, 589)
-        Me.TextBox47.Name = ""
+        Me.TextBox47.Name = "TextBox47"
         Me.TextBox47.Size = New System.Drawing.Size(41, 21)
         Me.TextBox47.TabIndex = 36
         '
@@ -807,7 +807,7 @@ Partial Public Class Form1
         '
         Me.NumericUpDown66.Location = New System.Drawing.Point(6, 27)
         Me.NumericUpDown66.Maximum = New Decimal(New Integer() {100000000, 0, 0, 0})
-        Me.NumericUpDown66.Name = ""
+        Me.NumericUpDown66.Name = "NumericUpDown66"
         Me.NumericUpDown66.Size = New System.Drawing.Size(54, 21)
         Me.NumericUpDown66.TabIndex = 37
         '
@@ -815,7 +815,7 @@ Partial Public Class Form1
         '
         Me.NumericUpDown67.Location = New System.Drawing.Point(71, 27)
         Me.NumericUpDown67.Maximum = New Decimal(New Integer() {100000000, 0, 0, 0})
-        Me.NumericUpDown67.Name = ""
+        Me.NumericUpDown67.Name = "NumericUpDown67"
         Me.NumericUpDown67.Size = New System.Drawing.Size(54, 21)
         Me.NumericUpDown67.TabIndex = 38
         '
@@ -835,7 +835,7 @@ Partial Public Class Form1
         '
         Me.NumericUpDown299.Location = New System.Drawing.Point(71, 71)
         Me.NumericUpDown299.Maximum = New Decimal(New Integer() {100000000, 0, 0, 0})
-        Me.NumericUpDown299.Name = ""
+        Me.NumericUpDown299.Name = "NumericUpDown299"
         Me.NumericUpDown299.Size = New System.Drawing.Size(54, 21)
         Me.NumericUpDown299.TabIndex = 42
         '
@@ -843,7 +843,7 @@ Partial Public Class Form1
         '
         Me.NumericUpDown300.Location = New System.Drawing.Point(6, 71)
         Me.NumericUpDown300.Maximum = New Decimal(New Integer() {100000000, 0, 0, 0})
-        Me.NumericUpDown300.Name = ""
+        Me.NumericUpDown300.Name = "NumericUpDown300"
         Me.NumericUpDown300.Size = New System.Drawing.Size(54, 21)
         Me.NumericUpDown300.TabIndex = 41
         '
@@ -852,7 +852,7 @@ Partial Public Class Form1
         Me.Label533.AutoSize = True
         Me.Label533.Font = New System.Drawing.Font("苹方-简", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Label533.Location = New System.Drawing.Point(60, 75)
-        Me.Label533.Name = ""
+        Me.Label533.Name = "Label533"
         Me.Label533.Size = New System.Drawing.Size(11, 12)
         Me.Label533.TabIndex = 40
         Me.Label533.Text = "~"
@@ -862,7 +862,7 @@ Partial Public Class Form1
         Me.Label539.AutoSize = True
         Me.Label539.Font = New System.Drawing.Font("苹方-简", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Label539.Location = New System.Drawing.Point(40, 55)
-        Me.Label539.Name = ""
+        Me.Label539.Name = "Label539"
         Me.Label539.Size = New System.Drawing.Size(53, 12)
     End Sub
 #End Region

@@ -3,6 +3,7 @@ Partial Class Form1
 
     Friend WithEvents QQ_Button4 As System.Windows.Forms.Button
     Friend WithEvents GroupBox134 As System.Windows.Forms.GroupBox
+    Friend WithEvents 数据尾部 As System.Windows.Forms.TextBox
     Friend WithEvents NumericUpDown298 As System.Windows.Forms.NumericUpDown
     Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
     Friend WithEvents NumericUpDown297 As System.Windows.Forms.NumericUpDown

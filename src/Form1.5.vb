@@ -274,7 +274,7 @@ Partial Public Class Form1
         Process.Start(StringTable.GetString(64108))
     End Sub
 
-    Private Sub CheckBox12_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CheckBox12_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox12.CheckedChanged
         With CType(sender, CheckBox)
             If .Checked = True Then
 

@@ -54,11 +54,11 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         保存条件(Me, SaveFileDialog1.FileName, False)
     End Sub
 
-    Private Sub Button22_Click(sender As Object, e As EventArgs)
+    Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
         Dim lstTemp As New List(Of String)
         Dim lstTemp2 As New List(Of String)
         ' Filtering works on a copy, so 直选全集 is left as it is.

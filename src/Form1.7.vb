@@ -106,7 +106,7 @@ Partial Public Class Form1
             ' tmax 1 allow one miss.
             If trad.Checked Then
                 t1 = True
-                ctlc = 找控件组(tgrp, "NumericUpDown组")
+                ctlc = 找控件组(tgrp, "ComboBox")
                 ' The Text goes through an implicit String to Integer conversion, so these boxes
                 ' must hold whole numbers.
                 tmin = ctlc(0).Text
@@ -349,7 +349,7 @@ Partial Public Class Form1
             trad = 找控件组(tgrp, "RadioButton组")(0)
             If trad.Checked Then
                 t1 = True
-                ctlc = 找控件组(tgrp, "NumericUpDown组")
+                ctlc = 找控件组(tgrp, "ComboBox")
                 tmin = ctlc(0).Text
                 tmax = ctlc(1).Text
             Else
@@ -496,7 +496,7 @@ Partial Public Class Form1
             trad = 找控件组(tgrp, "RadioButton组")(0)
             If trad.Checked Then
                 t1 = True
-                ctlc = 找控件组(tgrp, "NumericUpDown组")
+                ctlc = 找控件组(tgrp, "ComboBox")
                 tmin = ctlc(0).Text
                 tmax = ctlc(1).Text
             Else
@@ -770,7 +770,7 @@ Partial Public Class Form1
             trad = 找控件组(tgrp, "RadioButton组")(0)
             If trad.Checked Then
                 t1 = True
-                ctlc = 找控件组(tgrp, "NumericUpDown组")
+                ctlc = 找控件组(tgrp, "ComboBox")
                 tmin = ctlc(0).Text
                 tmax = ctlc(1).Text
             Else
@@ -1272,7 +1272,7 @@ Partial Public Class Form1
             trad = 找控件组(tgrp, "RadioButton组")(0)
             If trad.Checked Then
                 t1 = True
-                ctlc = 找控件组(tgrp, "NumericUpDown组")
+                ctlc = 找控件组(tgrp, "ComboBox")
                 tmin = ctlc(0).Text
                 tmax = ctlc(1).Text
             Else
@@ -1675,7 +1675,7 @@ Partial Public Class Form1
             trad = 找控件组(tgrp, "RadioButton组")(0)
             If trad.Checked Then
                 t1 = True
-                ctlc = 找控件组(tgrp, "NumericUpDown组")
+                ctlc = 找控件组(tgrp, "ComboBox")
                 tmin = ctlc(0).Text
                 tmax = ctlc(1).Text
             Else

@@ -95,7 +95,7 @@ Partial Public Class Form1
         Return Join(res.ToArray(), dis)
     End Function
 
-    Private Sub Button44_Click(sender As Object, e As EventArgs)
+    Private Sub Button44_Click(sender As Object, e As EventArgs) Handles Button44.Click
         导入条件(Me, Application.StartupPath & "\" & "TJ_ls.sai", True)
         调整combobox默认值(Me)
         Me.CheckBox149.Checked = False
@@ -117,7 +117,7 @@ Partial Public Class Form1
         TextBox58.Text = Join(lst.ToArray, "")
     End Sub
 
-    Private Sub OpenFileDialog2_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub OpenFileDialog2_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog2.FileOk
         Dim filename, s() As String
         With dgv交集工具
             ' The free-edition limit is checked before each file, so rows already added from this
@@ -140,13 +140,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Shared by ten buttons. Each button's parent GroupBox must hold a dgv号码组 and at least one
+    ''' Shared by ten buttons. Each button's parent GroupBox must hold a DataGridView and at least one
     ''' ComboBox. The first ComboBox's text goes into the second column.
     ''' </summary>
     Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button35.Click, Button124.Click, Button120.Click, Button100.Click, Button140.Click, Button136.Click, Button132.Click, Button128.Click, Button43.Click, Button62.Click
         Dim btn As Button = sender
         Dim gb As GroupBox = btn.Parent
-        Dim dgv As DataGridView = 找控件(gb, "dgv号码组")
+        Dim dgv As DataGridView = 找控件(gb, "DataGridView")
         Dim cmb As ComboBox = 找控件组(gb, "ComboBox")(0)
         With dgv
             Dim s As String = My.Computer.Clipboard.GetText()
@@ -202,7 +202,7 @@ Partial Public Class Form1
         OpenFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub 保存配置文件ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 保存配置文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 保存配置文件ToolStripMenuItem.Click
         SaveFileDialog1.InitialDirectory = Application.StartupPath & "\排列" & 星数 & "条件"
         ' Default name is the current time as yyyyMMddHHmmss, a 14-digit name that sorts in time
         ' order.
@@ -214,7 +214,7 @@ Partial Public Class Form1
     ''' Ticks only labelled check boxes. The type name must be exactly "CheckBox", so derived types
     ''' are skipped.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button4.Click, Button6.Click, Button8.Click, Button10.Click, Button12.Click, Button26.Click, Button41.Click, Button50.Click
         Dim gb As GroupBox = CType(sender, Button).Parent
 
         For Each cbx As Control In gb.Controls
@@ -229,7 +229,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Inverts every labelled check box in the same group.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, Button3.Click, Button5.Click, Button7.Click, Button9.Click, Button11.Click, Button13.Click, Button30.Click, Button49.Click
         Dim gb As GroupBox = CType(sender, Button).Parent
         For Each cbx As Control In gb.Controls
             If cbx.GetType.Name = "CheckBox" Then
@@ -249,7 +249,7 @@ Partial Public Class Form1
         Dim gb As GroupBox = btn.Parent
         Dim txt As TextBox = 找控件(gb, "TextBox58")
         Dim cmb As ComboBox = 找控件组(gb, "ComboBox")(0)
-        Dim dgv As DataGridView = 找控件(gb, "dgv号码组")
+        Dim dgv As DataGridView = 找控件(gb, "DataGridView")
         Dim s() As String
         With dgv
             s = 返回数字数组(True, txt.Text, StringResources.StringTable.GetString(64898))
@@ -270,13 +270,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Uses the first control whose type name is dgv号码组. If there is none, the empty placeholder
+    ''' Uses the first DataGridView among the button's siblings. If there is none, the empty placeholder
     ''' grid stays and nothing is removed.
     ''' </summary>
     Private Sub Button37_Click(sender As Object, e As EventArgs) Handles Button37.Click, Button16.Click, Button33.Click, Button108.Click, Button104.Click, Button126.Click, Button122.Click, Button118.Click, Button142.Click, Button138.Click, Button134.Click, Button130.Click, Button160.Click, Button29.Click, Button20.Click, Button164.Click, Button25.Click, Button60.Click, Button64.Click, Button88.Click, Button67.Click
         Dim dgv As New DataGridView
         For Each c As Control In CType(sender, Button).Parent.Controls
-            If c.GetType.Name = "dgv号码组" Then
+            If TypeOf c Is DataGridView Then
                 dgv = c
                 Exit For
             End If
@@ -294,7 +294,7 @@ Partial Public Class Form1
         If MsgBox("确定要清空该组数据吗？", vbOKCancel) = vbCancel Then Exit Sub
         Dim dgv As New DataGridView
         For Each c As Control In CType(sender, Button).Parent.Controls
-            If c.GetType.Name = "dgv号码组" Then
+            If TypeOf c Is DataGridView Then
                 dgv = c
                 Exit For
             End If
@@ -329,7 +329,7 @@ Partial Public Class Form1
 
         Next
         Dim cmb As ComboBox = 找控件组(gb, "ComboBox")(0)
-        Dim dgv As DataGridView = 找控件(gb, "dgv号码组")
+        Dim dgv As DataGridView = 找控件(gb, "DataGridView")
         With dgv
             If 免费版 Then
                 If gb.Text.Contains("胆") AndAlso .RowCount >= 5 Then
@@ -345,7 +345,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub Button75_Click(sender As Object, e As EventArgs)
+    Private Sub Button75_Click(sender As Object, e As EventArgs) Handles Button75.Click
         OpenFileDialog2.ShowDialog()
     End Sub
 End Class

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 	Friend WithEvents TextBox41 As TextBox
 
-	Private Sub Button76_Click(sender As Object, e As EventArgs)
+	Private Sub Button76_Click(sender As Object, e As EventArgs) Handles Button76.Click
 		If 免费版 Then
 			' The free edition stops at 5 rows. This is checked before the clipboard is read, so a
 			' refused paste does not advance 粘贴大底数.
@@ -31,7 +31,7 @@ Partial Public Class Form1
 		End If
 	End Sub
 
-	Private Sub Button77_Click(sender As Object, e As EventArgs)
+	Private Sub Button77_Click(sender As Object, e As EventArgs) Handles Button77.Click
 		Dim dgv大底 = dgv交集工具
 		' Removing a row shrinks SelectedRows, so the loop walks backwards to keep the remaining
 		' indexes valid.
@@ -40,12 +40,12 @@ Partial Public Class Form1
 		Next
 	End Sub
 
-	Private Sub Button81_Click(sender As Object, e As EventArgs)
+	Private Sub Button81_Click(sender As Object, e As EventArgs) Handles Button81.Click
 		dgv交集工具.Rows.Clear()
 		粘贴大底数 = 0
 	End Sub
 
-	Private Sub Button80_Click(sender As Object, e As EventArgs)
+	Private Sub Button80_Click(sender As Object, e As EventArgs) Handles Button80.Click
 		Try
 			My.Computer.Clipboard.SetText(TextBox29.Text)
 		Catch ex As Exception
@@ -53,7 +53,7 @@ Partial Public Class Form1
 		End Try
 	End Sub
 
-	Private Sub Button79_Click(sender As Object, e As EventArgs)
+	Private Sub Button79_Click(sender As Object, e As EventArgs) Handles Button79.Click
 		SaveFileDialog2.Tag = TextBox29
 		SaveFileDialog2.ShowDialog()
 	End Sub

@@ -9,3 +9,11 @@ Namespace Global.StringResources
         End Function
     End Class
 End Namespace
+
+' Q023-Q026: hidden strings of the same kind, "" like every offset above.
+Module 隐藏字符串
+    Public ReadOnly Q023 As String = ""
+    Public ReadOnly Q024 As String = ""
+    Public ReadOnly Q025 As String = ""
+    Public ReadOnly Q026 As String = ""
+End Module
