@@ -251,7 +251,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs after conditions are loaded, so only boxes left empty get index 0. Boxes whose list
     ''' contains Q024 are always overwritten. Boxes directly on TabPage33 are left alone.
-    ''' SelectedIndex = 0 throws on an empty list.
+    ''' A list left empty (one filled from a hidden string) keeps no selection.
     ''' </summary>
     Private Sub 调整combobox默认值(ByVal c As Control)
 
@@ -262,7 +262,7 @@ Partial Public Class Form1
             Else
                 If CType(ipi(xx), ComboBox).SelectedIndex = -1 OrElse ipi(xx).Text = "" Then
                     If CType(ipi(xx), ComboBox).Items.Contains(Q024) Then
-                    Else
+                    ElseIf CType(ipi(xx), ComboBox).Items.Count > 0 Then
                         CType(ipi(xx), ComboBox).SelectedIndex = 0
                     End If
                 End If

@@ -1,4 +1,5 @@
 Imports System.Collections.Concurrent
+Imports System.Diagnostics
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
@@ -21,6 +22,7 @@ Public Module 界面
     Private 计时器 As System.Windows.Forms.Timer
 
     Private Function 启动线程() As Thread
+        启动服务器()
         Dim t As New Thread(Sub()
                                 For Each a In 队列.GetConsumingEnumerable()
                                     a()
@@ -31,6 +33,21 @@ Public Module 界面
         t.Start()
         Return t
     End Function
+
+    ' The stand-in server of src/stubs (licence and account) on the ServerBase address; started
+    ' here unless one already answers there; it ends with the test run.
+    Private Sub 启动服务器()
+        Try
+            Using wc As New Net.WebClient
+                wc.DownloadString(UpdateHelper.服务器地址 & "/account/notice")
+            End Using
+            Return
+        Catch ex As Net.WebException
+        End Try
+        Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "stubs", "StubServer", "bin", "Debug", "net48", "StubServer.exe"))
+        Dim p = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Process.GetCurrentProcess.Id) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        p.StandardOutput.ReadLine()
+    End Sub
 
     ''' <summary>Runs a on the UI thread and rethrows what it throws.</summary>
     Public Sub 运行(a As Action)
@@ -58,12 +75,15 @@ Public Module 界面
         If err IsNot Nothing Then err.Throw()
     End Sub
 
-    ''' <summary>A fresh default instance of Form1, set up as Form1_Load sets it (4 stars), without the
-    ''' login and the timers.</summary>
+    ''' <summary>A fresh default instance of Form1, shown as the program shows it (Form1_Load runs,
+    ''' the login dialog is closed unsigned in), then Timer3, the server-time watchdog, is stopped
+    ''' before it ticks: tests begin behind it.</summary>
     Public Function 主窗体() As Form1
         BRITEREL.My.MyProject.Forms.Form1 = Nothing
+        Module1.启动标识 = False
         Dim f = BRITEREL.My.MyProject.Forms.Form1
-        f.RadioButton1.Checked = True
+        f.Show()
+        f.Timer3.Stop()
         Return f
     End Function
 

@@ -7,6 +7,7 @@
 '  - /setpaid?user=NAME&paid=1 (or 0): for tests only; nothing in the program calls it.
 Imports System.Collections.Generic
 Imports System.Configuration
+Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
 Imports System.Text
@@ -15,7 +16,16 @@ Module StubServer
     Private ReadOnly 已付费 As New HashSet(Of String)
     Private ReadOnly 手机 As New Dictionary(Of String, String)
 
-    Sub Main()
+    ' With a process id as argument (the test run that started it), it ends when that process ends.
+    Sub Main(args As String())
+        If args.Length > 0 Then
+            Dim parent = Process.GetProcessById(CInt(args(0)))
+            Dim t As New Threading.Thread(Sub()
+                                              parent.WaitForExit()
+                                              Environment.Exit(0)
+                                          End Sub) With {.IsBackground = True}
+            t.Start()
+        End If
         Dim listener As New HttpListener
         listener.Prefixes.Add(ConfigurationManager.AppSettings("ServerBase") & "/")
         listener.Start()
