@@ -80,9 +80,10 @@ Partial Public Class Form1
         ' end addresses these rows by position.
         dgv过滤记录.Rows.Clear()
 
-        ' One zero miss total per starting candidate.
+        ' One zero miss total per starting candidate; lstn and lstd start parallel to it, so the
+        ' licence rule's removals below find every index even when no section ran.
         For myI = 0 To lst.Count - 1
-            lstb.Add(0)
+            lstb.Add(0) : lstn.Add(0) : lstd.Add(0)
         Next
 
         ' 计次 starts at zero and advances once per section, whether or not the section is enabled.
