@@ -109,7 +109,7 @@ Partial Public Class Form1
                 Dim 近期趋势 As Double = 0
                 dic过滤重复.Clear()
                 lst大底以外号码.Clear()
-                Dim 号码() As String = dgv大底走势导入.Rows(r).Cells("单元格中奖号码").Value.ToString.Split() '大底中奖号码
+                Dim 号码() As String = dgv大底走势导入.Rows(r).Cells("单元格中奖号码").Value.ToString.Split(" "c, ","c) '大底中奖号码 (pasted and opened rows join with ",", dropped and sent ones with " ")
                 For i As Integer = 0 To 号码.Length - 1 '统计中奖号码,压入字典,
                     If Not dic过滤重复.ContainsKey(号码(i)) Then dic过滤重复.Add(号码(i), 0)
                 Next

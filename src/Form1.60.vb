@@ -26,7 +26,7 @@ Partial Public Class Form1
             Dim 行() As String = My.Computer.FileSystem.ReadAllText(TextBox175.Text, System.Text.Encoding.Default).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
             dgv奖号.Rows.Clear()
             For i As Integer = 0 To 行.Length - 1
-                Dim 数字() As String = 返回数字数组(False, 行(i), " ")
+                Dim 数字() As String = 返回数字数组不排序(False, 行(i), " ")
                 ' Column 0 the issue number, column 1 the draw's digits as one string.
                 If 数字.Length > 1 Then dgv奖号.Rows.Add(数字(0), Join(数字.Skip(1).ToArray, ""))
             Next

@@ -23,6 +23,8 @@ Public Module 界面
 
     Private Function 启动线程() As Thread
         启动服务器()
+        ' Mono's file dialogs open on the desktop folder and stop on a message when it is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim t As New Thread(Sub()
                                 For Each a In 队列.GetConsumingEnumerable()
                                     a()
@@ -36,6 +38,8 @@ Public Module 界面
 
     ' The stand-in server of src/stubs (licence and account) on the ServerBase address; started
     ' here unless one already answers there; it ends with the test run.
+    Private 服务器 As Process  ' kept, so that its standard input stays open
+
     Private Sub 启动服务器()
         Try
             Using wc As New Net.WebClient
@@ -45,8 +49,8 @@ Public Module 界面
         Catch ex As Net.WebException
         End Try
         Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "stubs", "StubServer", "bin", "Debug", "net48", "StubServer.exe"))
-        Dim p = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Process.GetCurrentProcess.Id) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        p.StandardOutput.ReadLine()
+        服务器 = Process.Start(New ProcessStartInfo("mono", """" & exe & """ tests") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardInput = True})
+        服务器.StandardOutput.ReadLine()
     End Sub
 
     ''' <summary>Runs a on the UI thread and rethrows what it throws.</summary>
@@ -90,14 +94,19 @@ Public Module 界面
     ' Ticks inside the program's modal loops: answers message boxes and hands other modal
     ' forms to the test.
     Private Sub 应答(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not f.Modal Then Continue For
-            If f.GetType.Name = "MessageBoxForm" Then
-                消息.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
-                f.DialogResult = 答(f, 确认)
-            ElseIf 对话框 IsNot Nothing Then
-                Dim d = 对话框 : 对话框 = Nothing
-                d(f)
+        Dim 模态 = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+        Dim 消息框 = 模态.Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+        For Each f In 消息框
+            消息.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            f.DialogResult = 答(f, 确认)
+        Next
+        ' A dialog is driven only once no message box of its own is open.
+        If 消息框.Count > 0 Then Return
+        For Each f In 模态
+            If 对话框 IsNot Nothing Then
+                ' Run after this tick, so that a box the dialog shows in turn is answered.
+                f.BeginInvoke(对话框, f)
+                对话框 = Nothing
             Else
                 f.DialogResult = DialogResult.Cancel
             End If

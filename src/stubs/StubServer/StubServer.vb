@@ -7,7 +7,6 @@
 '  - /setpaid?user=NAME&paid=1 (or 0): for tests only; nothing in the program calls it.
 Imports System.Collections.Generic
 Imports System.Configuration
-Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
 Imports System.Text
@@ -16,12 +15,12 @@ Module StubServer
     Private ReadOnly 已付费 As New HashSet(Of String)
     Private ReadOnly 手机 As New Dictionary(Of String, String)
 
-    ' With a process id as argument (the test run that started it), it ends when that process ends.
+    ' Started by the tests with the argument "tests", it ends when its standard input closes,
+    ' that is when the test run that started it ends.
     Sub Main(args As String())
         If args.Length > 0 Then
-            Dim parent = Process.GetProcessById(CInt(args(0)))
             Dim t As New Threading.Thread(Sub()
-                                              parent.WaitForExit()
+                                              Console.In.ReadToEnd()
                                               Environment.Exit(0)
                                           End Sub) With {.IsBackground = True}
             t.Start()
