@@ -645,7 +645,7 @@ Partial Public Class Form1
         '
         Me.DataGridViewTextBoxColumn127.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.DataGridViewTextBoxColumn127.FillWeight = 76.36552!
-        Me.DataGridViewTextBoxColumn127.HeaderText = "期号"
+        Me.DataGridViewTextBoxColumn127.HeaderText = "单元格名称"
         Me.DataGridViewTextBoxColumn127.Name = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn127.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
@@ -653,7 +653,7 @@ Partial Public Class Form1
         '
         Me.DataGridViewTextBoxColumn128.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.DataGridViewTextBoxColumn128.FillWeight = 76.36552!
-        Me.DataGridViewTextBoxColumn128.HeaderText = "号码"
+        Me.DataGridViewTextBoxColumn128.HeaderText = "单元格中奖号码"
         Me.DataGridViewTextBoxColumn128.Name = "DataGridViewTextBoxColumn3"
         '
         'DataGridViewTextBoxColumn129
@@ -667,36 +667,36 @@ Partial Public Class Form1
         '
         'Column34
         '
-        Me.Column34.HeaderText = "1"
+        Me.Column34.HeaderText = "单元格遗漏"
         Me.Column34.Name = "Column34"
         Me.Column34.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column36
         '
-        Me.Column36.HeaderText = "2"
+        Me.Column36.HeaderText = "单元格联中次数"
         Me.Column36.Name = "Column36"
         Me.Column36.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column37
         '
-        Me.Column37.HeaderText = "3"
+        Me.Column37.HeaderText = "单元格联不中次数"
         Me.Column37.Name = "Column37"
         Me.Column37.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column38
         '
-        Me.Column38.HeaderText = "4"
+        Me.Column38.HeaderText = "单元格当前连不中次数"
         Me.Column38.Name = "Column38"
         Me.Column38.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column40
         '
-        Me.Column40.HeaderText = "5"
+        Me.Column40.HeaderText = "单元格中奖率"
         Me.Column40.Name = "Column40"
         '
         'Column39
         '
-        Me.Column39.HeaderText = "6"
+        Me.Column39.HeaderText = "单元格近期趋势"
         Me.Column39.Name = "Column39"
         Me.Column39.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '

@@ -192,14 +192,27 @@ Public Class 号码Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J76_粘贴合并大底()
+    <Fact> Public Sub J76J78_粘贴合并大底后统计走势()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
+                    ' 5 stars: the draws are read whole (4 stars picks positions from ComboBox26,
+                    ' whose list comes from a hidden string).
+                    f.RadioButton2.Checked = True
                     f.TabControl2.SelectedTab = f.TabPage40
-                    Clipboard.SetText("5678 1234")
+                    Clipboard.SetText("54321 12345")
                     f.Button579.PerformClick()
                     Dim r = f.dgv大底走势导入.Rows(0)
-                    Assert.Equal({"1", "合并1", "1234,5678", "2"}, {r.Cells(0).Value, r.Cells(1).Value, r.Cells(2).Value, r.Cells(3).Value}.Select(Function(v) CStr(v)).ToArray)
+                    Assert.Equal({"1", "合并1", "12345,54321", "2"}, {r.Cells(0).Value, r.Cells(1).Value, r.Cells(2).Value, r.Cells(3).Value}.Select(Function(v) CStr(v)).ToArray)
+
+                    ' Twelve draws; the last ten are counted: miss, hit, hit, 4 misses, hit, 2 misses.
+                    For i = 1 To 12
+                        f.dgv奖号.Rows.Add(CStr(2024000 + i), If(i = 4 OrElse i = 5 OrElse i = 10, "12345", "99999"))
+                    Next
+                    f.NumericUpDown大底走势统计期数.Value = 10
+                    f.Button582.PerformClick()
+                    Assert.Equal({"2", "4", "0", "2", "30", "0.33"}, {"单元格遗漏", "单元格联中次数", "单元格联不中次数", "单元格当前连不中次数", "单元格中奖率", "单元格近期趋势"}.Select(Function(c) CStr(r.Cells(c).Value)).ToArray)
+                    ' The matrix: one column for the periods, one for the 大底 (by Name: Mono's column Clone shares the header cell).
+                    Assert.Equal({"彩期", "合并1"}, f.dgv大底走势.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name).ToArray)
                 End Sub)
     End Sub
 
