@@ -7,12 +7,8 @@ Public Class 快速输入0到9
     ' The box OK writes to; set by the caller.
     Friend tb As TextBox
 
-    ' The default instance is reused, so each opening starts with no box ticked.
     Private Sub 快速输入0到9_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
-        If Not Visible Then Return
-        For Each ck As CheckBox In GroupBox1.Controls
-            ck.Checked = False
-        Next
+        If Visible Then 清除勾选(GroupBox1)
     End Sub
 
     ''' <summary>
@@ -20,10 +16,6 @@ Public Class 快速输入0到9
     ''' number for 返回数字 and 返回数字数组, as TextBox55_TextChanged writes TextBox58.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim lst As New List(Of String)
-        For Each ck As CheckBox In GroupBox1.Controls
-            If ck.Checked Then lst.Add(ck.Text)
-        Next
-        tb.Text = Join(lst.ToArray, "")
+        tb.Text = 勾选文本(GroupBox1, "")
     End Sub
 End Class

@@ -7,22 +7,14 @@ Public Class 快速输入和值
     ' The box OK writes to; set by the caller.
     Friend tb As TextBox
 
-    ' The default instance is reused, so each opening starts with no box ticked.
     Private Sub 快速输入和值_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
-        If Not Visible Then Return
-        For Each ck As CheckBox In GroupBox1.Controls
-            ck.Checked = False
-        Next
+        If Visible Then 清除勾选(GroupBox1)
     End Sub
 
     ''' <summary>
     ''' Replaces tb's text with the ticked sums in ascending order, comma separated ("3,10,27").
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim lst As New List(Of String)
-        For Each ck As CheckBox In GroupBox1.Controls
-            If ck.Checked Then lst.Add(ck.Text)
-        Next
-        tb.Text = Join(lst.ToArray, ",")
+        tb.Text = 勾选文本(GroupBox1, ",")
     End Sub
 End Class
