@@ -242,8 +242,9 @@ Partial Public Class Form1
         Dim lst大底 As New List(Of String)
         Dim 大底 As String
         Dim 号码() As String
+        Dim 行 As New List(Of Integer)
         For i As Integer = 0 To dgv交集工具.Rows.Count - 1
-            If CStr(dgv交集工具(0, i).Value) <> "" Then lst大底.Add(dgv交集工具(4, i).Value.ToString)
+            If CStr(dgv交集工具(0, i).Value) <> "" Then lst大底.Add(dgv交集工具(4, i).Value.ToString) : 行.Add(i)
         Next
         ' Cancel leaves before any file is written. Each set overwrites its file and is written in
         ' the system's default encoding.
@@ -252,7 +253,7 @@ Partial Public Class Form1
         For j As Integer = 0 To lst大底.Count - 1
             大底 = lst大底(j)
             号码 = 返回数字数组(True, 大底, StringResources.StringTable.GetString(64616))
-            My.Computer.FileSystem.WriteAllText(fbd.SelectedPath & StringResources.StringTable.GetString(63436) & dgv交集工具(2, j).Value.ToString & StringResources.StringTable.GetString(64912), Join(号码, StringResources.StringTable.GetString(64374)), False, Encoding.Default)
+            My.Computer.FileSystem.WriteAllText(fbd.SelectedPath & StringResources.StringTable.GetString(63436) & dgv交集工具(2, 行(j)).Value.ToString & StringResources.StringTable.GetString(64912), Join(号码, StringResources.StringTable.GetString(64374)), False, Encoding.Default)
         Next
     End Sub
 
