@@ -280,7 +280,7 @@ Public Class 号码Tests
                         d.Button1.PerformClick()
                         Assert.Equal({"抱歉，此功能只限VIP用户使用。如需试用，请与作者联系！"}, 界面.消息)
                         Assert.Equal(0, d.TabControl1.TabPages.Count)
-                        设付费("1")
+                        界面.设付费("tnum", True)
                         d.Button1.PerformClick()
                         Dim 表 = Function(名 As String) CType(d.TabControl1.TabPages.Cast(Of TabPage).Single(Function(t) t.Text = 名).Controls(0), DataGridView)
                         Dim 行 = Function(g As DataGridView, i As Integer) Enumerable.Range(0, 3).Select(Function(c) CStr(g.Rows(i).Cells(c).Value)).ToArray
@@ -294,20 +294,12 @@ Public Class 号码Tests
                         Assert.Equal({"第1期", "1023456789-2501346789-3701245689-4901235678", "102-250-370-490"}, 行(g2, 0))
                         Assert.Equal({"出现次数", "0123456789-0251346789-0371245689-0491235678", "012-025-037-049"}, 行(g2, 1))
                     Finally
-                        设付费("0")
+                        界面.设付费("tnum", False)
                         ' Signed out again, so the next Form1's login, closed, starts the free edition.
                         用户登录.成功用户名 = ""
                         用户登录.成功密码 = ""
                         d.Dispose()
                     End Try
                 End Sub)
-    End Sub
-
-    ' Sets the stand-in account paid or unpaid and signs in again, as the program does.
-    Private Shared Sub 设付费(paid As String)
-        Using wc As New Net.WebClient
-            wc.DownloadString(UpdateHelper.服务器地址 & "/setpaid?user=tnum&paid=" & paid)
-        End Using
-        Assert.True(BRITEREL.My.MyProject.Forms.用户登录.获取用户信息("tnum", "p", False))
     End Sub
 End Class

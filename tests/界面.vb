@@ -91,6 +91,15 @@ Public Module 界面
         Return f
     End Function
 
+    ''' <summary>A test's own call to the billing stand-in: the account 用户 set paid or unpaid,
+    ''' then signed in again as the program signs in.</summary>
+    Public Sub 设付费(用户 As String, 付费 As Boolean)
+        Using wc As New Net.WebClient With {.Encoding = Text.Encoding.UTF8}
+            wc.DownloadString(UpdateHelper.服务器地址 & "/setpaid?user=" & Uri.EscapeDataString(用户) & "&paid=" & If(付费, "1", "0"))
+        End Using
+        Assert.True(BRITEREL.My.MyProject.Forms.用户登录.获取用户信息(用户, "p", False))
+    End Sub
+
     ' Ticks inside the program's modal loops: answers message boxes and hands other modal
     ' forms to the test.
     Private Sub 应答(sender As Object, e As EventArgs)

@@ -256,13 +256,13 @@ Public Class 结果Tests
                         f.TextBox46.Text = "x"
                         f.CheckBox58.Checked = True
                         Assert.Equal("x", f.TextBox46.Text)
-                        设付费("1")
+                        界面.设付费("tres", True)
                         f.CheckBox58.Checked = False
                         f.CheckBox58.Checked = True
                         Assert.Equal({"以下号码要求尽量满足任选", "总位数:2具体的号码行数为:1234560789", "",
                                       "以下号码要求尽量满足复式", "总位数:1具体的号码行数为:0123456789"}, f.TextBox46.Lines)
                     Finally
-                        设付费("0")
+                        界面.设付费("tres", False)
                         ' Signed out again, so the next Form1's login, closed, starts the free edition.
                         用户登录.成功用户名 = ""
                         用户登录.成功密码 = ""
@@ -304,13 +304,5 @@ Public Class 结果Tests
                     Assert.Same(f.TabPage5, f.TabControl2.SelectedTab)
                     Assert.Same(f.TabPage25, f.TabControl7.SelectedTab)
                 End Sub)
-    End Sub
-
-    ' Sets the stand-in account paid or unpaid and signs in again, as the program does.
-    Private Shared Sub 设付费(paid As String)
-        Using wc As New Net.WebClient
-            wc.DownloadString(UpdateHelper.服务器地址 & "/setpaid?user=tres&paid=" & paid)
-        End Using
-        Assert.True(BRITEREL.My.MyProject.Forms.用户登录.获取用户信息("tres", "p", False))
     End Sub
 End Class

@@ -7,12 +7,6 @@ Public Class 账户Tests
         用户登录.成功用户名 = "" : 用户登录.成功密码 = "" : 用户登录.成功邀请码 = ""
     End Sub
 
-    Private Shared Sub 设付费(user As String, paid As Integer)
-        Using wc As New Net.WebClient With {.Encoding = Text.Encoding.UTF8}
-            wc.DownloadString(UpdateHelper.服务器地址 & "/setpaid?user=" & Uri.EscapeDataString(user) & "&paid=" & paid)
-        End Using
-    End Sub
-
     ' Sign-in: any non-empty name and password; the stand-in answers unpaid; an empty name fails
     ' with the server's message and keeps the earlier sign-in.
     <Fact> Public Sub 登录()
@@ -54,14 +48,13 @@ Public Class 账户Tests
                         Assert.Equal(5, f.dgv交集工具.RowCount)
                         Assert.Equal({""}, 界面.消息)
                         Assert.Equal({"", "", 1, "d1.sai", "012 345 678", 3}, f.dgv交集工具.Rows(0).Cells.Cast(Of DataGridViewCell).Take(6).Select(Function(c) c.Value).ToArray)
-                        设付费(用户, 1)
-                        Assert.True(BRITEREL.My.MyProject.Forms.用户登录.获取用户信息(用户, "pw", False))
+                        界面.设付费(用户, True)
                         Assert.False(f.免费版)
                         拖放(f.dgv交集工具, {文件(5)})
                         Assert.Equal(6, f.dgv交集工具.RowCount)
                         Assert.Single(界面.消息)
                     Finally
-                        设付费(用户, 0)
+                        界面.设付费(用户, False)
                         退出()
                         Directory.Delete(目录, True)
                     End Try

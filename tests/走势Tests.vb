@@ -174,7 +174,7 @@ Public Class 走势Tests
                         f.dgv交集工具.Rows.Add("开奖号码", "", "", "第2期", "1357-2468", "")
                         d.CheckBox14.Checked = True
                         d.NumericUpDown2.Value = 3
-                        设付费("1")
+                        界面.设付费("ttrend", True)
                         d.Button1.PerformClick()
                         Dim g = CType(d.TabControl1.SelectedTab.Controls(0), DataGridView)
                         Assert.Equal({"3801245679", "6012345789"}, {CStr(g.Rows(0).Cells(1).Value), CStr(g.Rows(1).Cells(1).Value)})
@@ -190,19 +190,11 @@ Public Class 走势Tests
                         d.Button4.PerformClick()
                         Assert.Equal("601", Clipboard.GetText)
                     Finally
-                        设付费("0")
+                        界面.设付费("ttrend", False)
                         用户登录.成功用户名 = ""
                         用户登录.成功密码 = ""
                         d.Dispose()
                     End Try
                 End Sub)
-    End Sub
-
-    ' As in 号码Tests: the stand-in account paid or unpaid, signed in again.
-    Private Shared Sub 设付费(paid As String)
-        Using wc As New Net.WebClient
-            wc.DownloadString(UpdateHelper.服务器地址 & "/setpaid?user=ttrend&paid=" & paid)
-        End Using
-        Assert.True(BRITEREL.My.MyProject.Forms.用户登录.获取用户信息("ttrend", "p", False))
     End Sub
 End Class
