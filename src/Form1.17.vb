@@ -182,6 +182,7 @@ Partial Public Class Form1
             .Columns.Add(col.Clone)
             col.AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
             For i = 0 To dgv大底走势导入.RowCount - 1 '添加列
+                col.HeaderCell = New DataGridViewColumnHeaderCell   ' Mono's Clone shares the header cell
                 col.HeaderText = dgv大底走势导入.Rows(i).Cells("单元格名称").Value.ToString
                 col.Name = col.HeaderText
                 .Columns.Add(col.Clone())

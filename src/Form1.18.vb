@@ -93,7 +93,8 @@ Partial Public Class Form1
 
                     ' RowCount is read before Add, which gives a 1-based serial. For example, the
                     ' row added to an empty grid gets 1. 统计0123D must return at least four values.
-                    dgv.Rows.Add("√", "√", dgv.RowCount + 1, "第" & 粘贴大底数, Join(ArrsTemp, " "), ArrsTemp.Length, bMi(0), bMi(1), bMi(2), bMi(3), 大底单码排序(ArrsTemp))
+                    ' Values past the grid's last column are left out (Mono throws on them).
+                    dgv.Rows.Add(New Object() {"√", "√", dgv.RowCount + 1, "第" & 粘贴大底数, Join(ArrsTemp, " "), ArrsTemp.Length, bMi(0), bMi(1), bMi(2), bMi(3), 大底单码排序(ArrsTemp)}.Take(dgv.ColumnCount).ToArray)
                 Else
 
                     dgv.Rows.Add("√", "√", dgv.RowCount + 1, "第" & 粘贴大底数, Join(ArrsTemp, " "), ArrsTemp.Length)

@@ -1,4 +1,4 @@
-Imports System.Text
+﻿Imports System.Text
 Imports Microsoft.Win32
 Imports System.Management
 Imports System.Math
@@ -282,9 +282,9 @@ Partial Public Class Form1
             End If
         Next
         With dgv
-            ' Removing from the end keeps the remaining SelectedRows indexes valid.
-            For i As Integer = .SelectedRows.Count - 1 To 0 Step -1
-                .Rows.Remove(.SelectedRows(i))
+            ' The selected rows are taken first: removing a row can change the selection.
+            For Each r As DataGridViewRow In .SelectedRows.Cast(Of DataGridViewRow).ToList
+                .Rows.Remove(r)
             Next
         End With
     End Sub

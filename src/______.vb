@@ -53,6 +53,7 @@ Public Class 大底参数统计
                 ' A column can belong to only one DataGridView, so each grid gets a clone of this
                 ' template.
                 With 新表列
+                    .HeaderCell = New DataGridViewColumnHeaderCell   ' Mono's Clone shares the header cell
                     .HeaderText = Adding字符(i)
                     ' The 类型 column is sized to its text; the other two share the remaining width.
                     If .HeaderText = "类型" Then .AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells Else .AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill

@@ -83,6 +83,13 @@ Public Class 用户登录
         If 获取用户信息(TextBox1.Text, TextBox2.Text, True) Then Close()
     End Sub
 
+    ' A page taken out of TabControl1 leaves the selected place to the next page, which Mono does not
+    ' show (J4d keeps tab 3 alone): the selected page is selected afresh, so it shows.
+    Private Sub TabControl1_ControlRemoved(sender As Object, e As ControlEventArgs) Handles TabControl1.ControlRemoved
+        Dim i = TabControl1.SelectedIndex
+        If i < TabControl1.TabCount Then TabControl1.SelectedIndex = -1 : TabControl1.SelectedIndex = i
+    End Sub
+
     ' Phone binding (tab 3).
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         MsgBox(访问("/account/bindphone" & 参数(成功用户名, 成功密码) & "&phone=" & Uri.EscapeDataString(TextBox3.Text)))

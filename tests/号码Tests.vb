@@ -211,8 +211,8 @@ Public Class 号码Tests
                     f.NumericUpDown大底走势统计期数.Value = 10
                     f.Button582.PerformClick()
                     Assert.Equal({"2", "4", "0", "2", "30", "0.33"}, {"单元格遗漏", "单元格联中次数", "单元格联不中次数", "单元格当前连不中次数", "单元格中奖率", "单元格近期趋势"}.Select(Function(c) CStr(r.Cells(c).Value)).ToArray)
-                    ' The matrix: one column for the periods, one for the 大底 (by Name: Mono's column Clone shares the header cell).
-                    Assert.Equal({"彩期", "合并1"}, f.dgv大底走势.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name).ToArray)
+                    ' The matrix: one column for the periods, one for the 大底.
+                    Assert.Equal({"彩期", "合并1"}, f.dgv大底走势.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray)
                 End Sub)
     End Sub
 
@@ -252,16 +252,12 @@ Public Class 号码Tests
                     f.CheckBox237.Checked = True
                     f.CheckBox226.Checked = True
                     f.TextBox41.Text = "1234"
-                    ' The grid has 7 columns and this job adds 11 values: .NET drops the surplus,
-                    ' Mono throws, so four columns are added to see them.
-                    For i = 1 To 4
-                        f.dgv交集工具.Columns.Add("x" & i, "")
-                    Next
                     f.Button581.PerformClick()
                     Assert.Same(f.TabPage3, f.TabControl2.SelectedTab)
                     Assert.Equal(1, f.dgv交集工具.RowCount)
                     Dim r = f.dgv交集工具.Rows(0)
-                    Assert.Equal({"√", "√", "1", "第1", "1234 1235 1245 5678", "4", "1", "1", "1", "0", "1253467809"}, Enumerable.Range(0, 11).Select(Function(c) CStr(r.Cells(c).Value)).ToArray)
+                    ' The grid's seven columns take the first seven values, as .NET puts them.
+                    Assert.Equal({"√", "√", "1", "第1", "1234 1235 1245 5678", "4", "1"}, Enumerable.Range(0, 7).Select(Function(c) CStr(r.Cells(c).Value)).ToArray)
                 End Sub)
     End Sub
 
@@ -293,6 +289,9 @@ Public Class 号码Tests
                         Dim g2 = 表("组选")
                         Assert.Equal({"第1期", "1023456789-2501346789-3701245689-4901235678", "102-250-370-490"}, 行(g2, 0))
                         Assert.Equal({"出现次数", "0123456789-0251346789-0371245689-0491235678", "012-025-037-049"}, 行(g2, 1))
+                        For Each g In {g1, g2}
+                            Assert.Equal({"类型", "结果", "范围"}, g.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray)
+                        Next
                     Finally
                         界面.设付费("tnum", False)
                         ' Signed out again, so the next Form1's login, closed, starts the free edition.

@@ -141,14 +141,19 @@ Public Class 控件Tests
                     f.TabControl2.SelectedTab = f.TabPage10
                     f.TabControl3.SelectedTab = f.TabPage15
                     Dim g = f.dgv多组不定位匹配1
-                    g.Rows.Add("12", "", True)
-                    g.Rows.Add("34", "", True)
-                    ' One row: with several, Mono's grid moves the selection flags down when a row
-                    ' above is removed, so the loop would take the wrong ones.
+                    For Each n In {"11", "22", "33", "44", "55"}
+                        g.Rows.Add(n, "", True)
+                    Next
                     g.ClearSelection()
                     g.Rows(1).Selected = True
+                    g.Rows(3).Selected = True
                     f.Button37.PerformClick()
-                    Assert.Equal({"12"}, 行(g, 0))
+                    Assert.Equal({"11", "33", "55"}, 行(g, 0))
+                    g.Rows(0).Selected = True
+                    g.Rows(1).Selected = True
+                    g.Rows(2).Selected = True
+                    f.Button37.PerformClick()
+                    Assert.Empty(行(g, 0))
                 End Sub)
     End Sub
 

@@ -94,6 +94,10 @@ Public Class 账户Tests
                         Assert.Equal(0, 登录.ListBox1.Items.Count)
                         f.绑定手机号ToolStripMenuItem.PerformClick()
                         Assert.Equal({登录.tps(3)}, 登录.TabControl1.TabPages.Cast(Of TabPage).ToArray)
+                        Assert.True(登录.TextBox3.Visible AndAlso 登录.Button2.Visible)
+                        登录.TextBox3.Text = "13800000000"
+                        登录.Button2.PerformClick()
+                        Assert.Equal({"OK"}, 界面.消息)
                     Finally
                         退出()
                         登录.Close()

@@ -46,7 +46,7 @@ Public Class 走势Tests
     End Function
 
     Private Shared Function 矩阵列(f As Form1) As String()
-        Return f.dgv大底走势.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name).ToArray
+        Return f.dgv大底走势.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray
     End Function
 
     <Fact> Public Sub J74_选文件导入大底()
