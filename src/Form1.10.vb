@@ -219,7 +219,7 @@ Partial Public Class Form1
                 cz = .Rows(i).Cells(4).Value.ToString
                 ' Column 4 may hold numbers wrapped in any of these separators. A row counts as a
                 ' hit only if the whole number appears as one token.
-                ss = cz.Split(New String() {",", ">", "[", "]", "|", "{", "}"}, StringSplitOptions.RemoveEmptyEntries)
+                ss = cz.Split(New String() {",", ">", "[", "]", "|", "{", "}", " "}, StringSplitOptions.RemoveEmptyEntries)
                 If ss.Contains(TextBox41.Text) Then
                     sum1 += 1
                     cs = 0

@@ -253,7 +253,7 @@ Partial Public Class Form1
         End If
         Dim temp1 As Integer
         For temp1 = 0 To dgv大底分割.RowCount - 1
-            临时1 = dgv大底分割(3, temp1).Value.ToString
+            临时1 = dgv大底分割(2, temp1).Value.ToString
             临时2 = 返回数字数组(True, 临时1, StringResources.StringTable.GetString(64616))
             ' The limit is rechecked per row. Rows added before it trips stay, and the tab switch
             ' is skipped.

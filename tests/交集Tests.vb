@@ -103,19 +103,19 @@ Public Class 交集Tests
     End Sub
 
     ' Typing a 星数-long number in TextBox41 checks every row: a hit is the whole number as one
-    ' token between , > [ ] | { }. Label545: hits, misses, longest miss run (joiners hidden: "").
+    ' token between , > [ ] | { } and spaces. Label545: hits, misses, longest miss run (joiners hidden: "").
     <Fact> Public Sub J30_输入号码查各行是否命中()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
-                    交集行(f, "1234,5678", "9999", "5678", "[1234]", "12345")
+                    交集行(f, "1234,5678", "5678 1234", "5678", "[1234]", "12345")
                     Dim 原 = f.Label545.Text
                     f.TextBox41.Text = "123"
                     Assert.Equal(原, f.Label545.Text)
                     Assert.Equal(New Object() {"", "", "", "", ""}, 列(f.dgv交集工具, 6))
                     f.TextBox41.Text = "1234"
-                    Assert.Equal(New Object() {"有效", "无效", "无效", "有效", "无效"}, 列(f.dgv交集工具, 6))
-                    Assert.Equal({Color.Empty, Color.Red, Color.Red, Color.Empty, Color.Red}, f.dgv交集工具.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DefaultCellStyle.BackColor).ToArray)
-                    Assert.Equal("命中期数：232</br>", f.Label545.Text)
+                    Assert.Equal(New Object() {"有效", "有效", "无效", "有效", "无效"}, 列(f.dgv交集工具, 6))
+                    Assert.Equal({Color.Empty, Color.Empty, Color.Red, Color.Empty, Color.Red}, f.dgv交集工具.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DefaultCellStyle.BackColor).ToArray)
+                    Assert.Equal("命中期数：321</br>", f.Label545.Text)
                 End Sub)
     End Sub
 

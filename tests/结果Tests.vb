@@ -102,7 +102,7 @@ Public Class 结果Tests
                     Assert.Equal({"如4浮345", "如4浮345", "1", "第1", "1234,5678", "2", ""}, 行(f.dgv交集工具, 0))
 
                     f.TabControl2.SelectedTab = f.TabPage1
-                    f.dgv大底分割.Rows.Add("a", "b", "c", "9999 1111")
+                    f.dgv大底分割.Rows.Add("a", "b", "9999,1111", 2)
                     f.CheckBox172.Checked = False
                     f.Button144.PerformClick()
                     Assert.Same(f.TabPage3, f.TabControl2.SelectedTab)
