@@ -79,10 +79,9 @@ Partial Public Class Form1
     End Sub
     Private Sub Button578_Click(sender As Object, e As EventArgs) Handles Button578.Click
         With dgv大底走势导入
-            ' Rows are removed from the last selected index down, because each removal shrinks
-            ' SelectedRows.
-            For i = .SelectedRows.Count - 1 To 0 Step -1
-                .Rows.Remove(.SelectedRows(i))
+            ' The selected rows are taken first: removing a row can change the selection.
+            For Each r As DataGridViewRow In .SelectedRows.Cast(Of DataGridViewRow).ToList
+                .Rows.Remove(r)
             Next
         End With
     End Sub

@@ -60,9 +60,9 @@ Partial Public Class Form1
 
     Private Sub Button196_Click(sender As Object, e As EventArgs) Handles Button196.Click
         With dgv奖号
-            ' Walks backwards because each removal shrinks SelectedRows.
-            For i As Integer = .SelectedRows.Count - 1 To 0 Step -1
-                .Rows.Remove(.SelectedRows(i))
+            ' The selected rows are taken first: removing a row can change the selection.
+            For Each r As DataGridViewRow In .SelectedRows.Cast(Of DataGridViewRow).ToList
+                .Rows.Remove(r)
             Next
         End With
     End Sub

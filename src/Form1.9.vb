@@ -33,10 +33,9 @@ Partial Public Class Form1
 
 	Private Sub Button77_Click(sender As Object, e As EventArgs) Handles Button77.Click
 		Dim dgv大底 = dgv交集工具
-		' Removing a row shrinks SelectedRows, so the loop walks backwards to keep the remaining
-		' indexes valid.
-		For i = dgv大底.SelectedRows.Count - 1 To 0 Step -1
-			dgv大底.Rows.Remove(dgv大底.SelectedRows(i))
+		' The selected rows are taken first: removing a row can change the selection.
+		For Each r As DataGridViewRow In dgv大底.SelectedRows.Cast(Of DataGridViewRow).ToList
+			dgv大底.Rows.Remove(r)
 		Next
 	End Sub
 

@@ -160,8 +160,10 @@ Public Class 号码Tests
                     f.TabControl2.SelectedTab = f.TabPage1
                     f.dgv大底拼接.Rows.Add("大底", 1, "测试1", "12", "12 34", 2)
                     f.dgv大底拼接.Rows.Add("大底", 2, "测试2", "12", "56 78", 2)
+                    f.dgv大底拼接.Rows.Add("大底", 3, "测试3", "12", "90 12", 2)
                     f.dgv大底拼接.ClearSelection()
                     f.dgv大底拼接.Rows(0).Selected = True
+                    f.dgv大底拼接.Rows(2).Selected = True
                     f.Button96.PerformClick()
                     Assert.Equal(1, f.dgv大底拼接.RowCount)
                     Assert.Equal("测试2", f.dgv大底拼接.Rows(0).Cells(2).Value)
@@ -222,11 +224,13 @@ Public Class 号码Tests
                     f.TabControl2.SelectedTab = f.TabPage40
                     f.dgv大底走势导入.Rows.Add(1, "a", "1234", 1)
                     f.dgv大底走势导入.Rows.Add(2, "b", "5678", 1)
+                    f.dgv大底走势导入.Rows.Add(3, "c", "9012", 1)
                     f.dgv大底走势导入.ClearSelection()
-                    f.dgv大底走势导入.Rows(1).Selected = True
+                    f.dgv大底走势导入.Rows(0).Selected = True
+                    f.dgv大底走势导入.Rows(2).Selected = True
                     f.Button578.PerformClick()
                     Assert.Equal(1, f.dgv大底走势导入.RowCount)
-                    Assert.Equal("a", f.dgv大底走势导入.Rows(0).Cells(1).Value)
+                    Assert.Equal("b", f.dgv大底走势导入.Rows(0).Cells(1).Value)
                     f.Button583.PerformClick()
                     Assert.Equal(0, f.dgv大底走势导入.RowCount)
                 End Sub)

@@ -177,7 +177,7 @@ Public Class 开奖Tests
                 End Sub)
     End Sub
 
-    ' Four draws in dgv奖号 on TabPage1, rows 1 and 2 selected.
+    ' Four draws in dgv奖号 on TabPage1, rows 0 and 2 selected.
     Private Shared Function 选中两行的窗体() As Form1
         Dim f = 界面.主窗体()
         f.TabControl2.SelectedTab = f.TabPage1
@@ -185,7 +185,7 @@ Public Class 开奖Tests
             f.dgv奖号.Rows.Add("202400" & i, i & "111")
         Next
         f.dgv奖号.ClearSelection()
-        f.dgv奖号.Rows(1).Selected = True
+        f.dgv奖号.Rows(0).Selected = True
         f.dgv奖号.Rows(2).Selected = True
         Return f
     End Function
@@ -194,7 +194,7 @@ Public Class 开奖Tests
         界面.运行(Sub()
                     Dim f = 选中两行的窗体()
                     f.Button196.PerformClick()
-                    Assert.Equal({"2024001 1111", "2024004 4111"}, 奖号(f))
+                    Assert.Equal({"2024002 2111", "2024004 4111"}, 奖号(f))
                 End Sub)
     End Sub
 
@@ -202,7 +202,7 @@ Public Class 开奖Tests
         界面.运行(Sub()
                     Dim f = 选中两行的窗体()
                     f.Button201.PerformClick()
-                    Assert.Equal({"2024002 2111", "2024003 3111"}, 奖号(f))
+                    Assert.Equal({"2024001 1111", "2024003 3111"}, 奖号(f))
                 End Sub)
     End Sub
 

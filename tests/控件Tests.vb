@@ -258,9 +258,10 @@ Public Class 控件Tests
                         f.Button76.PerformClick()
                     Next
                     g.ClearSelection()
-                    g.Rows(1).Selected = True
+                    g.Rows(0).Selected = True
+                    g.Rows(2).Selected = True
                     f.Button77.PerformClick()
-                    Assert.Equal({"1111", "3333"}, 行(g, 4))
+                    Assert.Equal({"2222"}, 行(g, 4))
                     f.Button81.PerformClick()
                     Assert.Equal(0, g.RowCount)
                     ' The paste counter starts again: the row is named ST(53692) & 1.
