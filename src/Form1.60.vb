@@ -67,6 +67,11 @@ Partial Public Class Form1
         End With
     End Sub
 
+    ' 「从工具拷入」 beside dgv交集工具: the statistics form reads that grid's draw rows.
+    Private Sub Button441_Click(sender As Object, e As EventArgs) Handles Button441.Click
+        大底参数统计.Show()
+    End Sub
+
     Private Sub Button201_Click(sender As Object, e As EventArgs) Handles Button201.Click
         With dgv奖号
             ' Keeps the selected rows only.

@@ -5,18 +5,23 @@
 Public Class UpdateHelper
     Public 线路 As Integer
     Public tssl As ToolStripStatusLabel
-    ' No code sets a name; "" keeps the Contains checks in Form1 working.
-    Public 彩票名称 As String = ""
+    ' The lottery name: the 彩票名称 setting of App.config, "" by default.
+    Public 彩票名称 As String = 设置("彩票名称")
 
     ''' <summary>
-    ''' Base address of the account and licence servers: the ServerBase setting of App.config
-    ''' (BRITEREL.exe.config), read from the file beside this assembly so a test host finds it too.
+    ''' Base address of the account and licence servers: the ServerBase setting of App.config.
     ''' </summary>
     Public Shared ReadOnly Property 服务器地址 As String
         Get
-            Return System.Configuration.ConfigurationManager.OpenExeConfiguration(GetType(UpdateHelper).Assembly.Location).AppSettings.Settings("ServerBase").Value
+            Return 设置("ServerBase")
         End Get
     End Property
+
+    ' A setting of App.config (BRITEREL.exe.config), read from the file beside this assembly so a
+    ' test host finds it too.
+    Private Shared Function 设置(键 As String) As String
+        Return System.Configuration.ConfigurationManager.OpenExeConfiguration(GetType(UpdateHelper).Assembly.Location).AppSettings.Settings(键).Value
+    End Function
 
     ''' <summary>
     ''' Issue numbers are taken as plain integers: the next one is the number plus one.

@@ -62,29 +62,43 @@ Public Class 开奖Tests
                 End Sub)
     End Sub
 
+    ' The lottery name comes from the 彩票名称 setting of BRITEREL.exe.config: empty, CheckBox165
+    ' starts nothing; "低频PK10", Timer1 reloads the draw file.
     <Fact> Public Sub 自动刷新时新一期追加后重新载入()
+        Dim 配置 = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(Form1).Assembly.Location)
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
-                    f.Updater.彩票名称 = "低频PK10"
                     f.CheckBox165.Checked = True
-                    Assert.True(f.Timer1.Enabled)
-                    Using t As New 开奖文件(三期)
-                        f.RadioButton173.Checked = True
-                        拖入(f, t.路径)
-                        等到(Function() f.dgv奖号.RowCount = 3)
-                        Assert.True(f.Timer1.Enabled)
-                        Assert.Equal(10000, f.Timer1.Interval)
-                        ' The file clock is coarser than Now: a new draw comes later than the load.
-                        Threading.Thread.Sleep(50)
-                        t.追加("2024004 45678")
-                        ' Stands in for the 10 s wait until the next tick.
-                        f.Timer1.Interval = 1
-                        等到(Function() f.dgv奖号.RowCount = 4)
-                        Assert.Equal("2024004 45678", 奖号(f).Last)
-                        f.CheckBox165.Checked = False
-                        Assert.False(f.Timer1.Enabled)
-                    End Using
+                    Assert.False(f.Timer1.Enabled)
                 End Sub)
+        配置.AppSettings.Settings("彩票名称").Value = "低频PK10"
+        配置.Save()
+        Try
+            界面.运行(Sub()
+                        Dim f = 界面.主窗体()
+                        f.CheckBox165.Checked = True
+                        Assert.True(f.Timer1.Enabled)
+                        Using t As New 开奖文件(三期)
+                            f.RadioButton173.Checked = True
+                            拖入(f, t.路径)
+                            等到(Function() f.dgv奖号.RowCount = 3)
+                            Assert.True(f.Timer1.Enabled)
+                            Assert.Equal(10000, f.Timer1.Interval)
+                            ' The file clock is coarser than Now: a new draw comes later than the load.
+                            Threading.Thread.Sleep(50)
+                            t.追加("2024004 45678")
+                            ' Stands in for the 10 s wait until the next tick.
+                            f.Timer1.Interval = 1
+                            等到(Function() f.dgv奖号.RowCount = 4)
+                            Assert.Equal("2024004 45678", 奖号(f).Last)
+                            f.CheckBox165.Checked = False
+                            Assert.False(f.Timer1.Enabled)
+                        End Using
+                    End Sub)
+        Finally
+            配置.AppSettings.Settings("彩票名称").Value = ""
+            配置.Save()
+        End Try
     End Sub
 
     Private Shared ReadOnly 分隔 As String = StrDup(20, "/ ") & ")</font>"

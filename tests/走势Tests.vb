@@ -143,20 +143,23 @@ Public Class 走势Tests
         End Try
     End Sub
 
-    ' Load reads and FormClosed writes \条件\config.ini (the default is 1).
+    ' Button441 shows the form's default instance; Load reads and FormClosed writes
+    ' \条件\config.ini (the default is 1).
     <Fact> Public Sub J82_参数统计窗体保存设置()
         Dim 文件 = Application.StartupPath & "\条件\config.ini"
         Try
             界面.运行(Sub()
-                        界面.主窗体()
-                        Dim d As New 大底参数统计
-                        d.Show()
+                        Dim f = 界面.主窗体()
+                        f.TabControl2.SelectedTab = f.TabPage3
+                        f.Button441.PerformClick()
+                        Dim d = BRITEREL.My.MyProject.Forms.大底参数统计
+                        Assert.True(d.Visible)
                         d.NumericUpDown2.Value = 7
                         d.Close()
-                        Dim d2 As New 大底参数统计
-                        d2.Show()
-                        Assert.Equal(7D, d2.NumericUpDown2.Value)
-                        d2.Dispose()
+                        f.Button441.PerformClick()
+                        Assert.NotSame(d, BRITEREL.My.MyProject.Forms.大底参数统计)
+                        Assert.Equal(7D, BRITEREL.My.MyProject.Forms.大底参数统计.NumericUpDown2.Value)
+                        BRITEREL.My.MyProject.Forms.大底参数统计.Close()
                     End Sub)
         Finally
             删(文件)
