@@ -564,7 +564,7 @@ Partial Public Class Form1
         Me.dgv大底走势.Name = "dgv大底走势"
         Me.dgv大底走势.ReadOnly = True
         Me.dgv大底走势.RowHeadersVisible = False
-        Me.dgv大底走势.RowTemplate.Height = 18
+        Me.dgv大底走势.RowTemplate.Height = 20
         Me.dgv大底走势.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.CellSelect
         Me.dgv大底走势.Size = New System.Drawing.Size(826, 262)
         Me.dgv大底走势.TabIndex = 1
@@ -627,7 +627,7 @@ Partial Public Class Form1
         Me.dgv大底走势导入.Location = New System.Drawing.Point(3, 17)
         Me.dgv大底走势导入.Name = "dgv大底走势导入"
         Me.dgv大底走势导入.RowHeadersVisible = False
-        Me.dgv大底走势导入.RowTemplate.Height = 18
+        Me.dgv大底走势导入.RowTemplate.Height = 20
         Me.dgv大底走势导入.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgv大底走势导入.Size = New System.Drawing.Size(696, 204)
         Me.dgv大底走势导入.TabIndex = 1
