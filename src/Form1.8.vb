@@ -1,4 +1,4 @@
-﻿Imports System.Text
+Imports System.Text
 Imports Microsoft.Win32
 Imports System.Management
 Imports System.Math

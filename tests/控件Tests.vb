@@ -149,6 +149,7 @@ Public Class 控件Tests
                     g.Rows(3).Selected = True
                     f.Button37.PerformClick()
                     Assert.Equal({"11", "33", "55"}, 行(g, 0))
+                    g.ClearSelection()
                     g.Rows(0).Selected = True
                     g.Rows(1).Selected = True
                     g.Rows(2).Selected = True
