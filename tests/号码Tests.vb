@@ -236,8 +236,7 @@ Public Class 号码Tests
                 End Sub)
     End Sub
 
-    ' The trend matrix cannot be drawn here (J78: the import grid has no columns of the names the
-    ' statistics read), so a two-column matrix is laid out directly: period rows, then the select
+    ' A two-column matrix is laid out directly: period rows, then the select
     ' row (RowCount - 8) and seven more. Only LightBlue columns go to the intersection tool; with
     ' CheckBox226 the row gets how many numbers differ from TextBox41 in 0..3 places and the
     ' digits ranked by count.
