@@ -238,8 +238,8 @@ Public Class 号码Tests
 
     ' A two-column matrix is laid out directly: period rows, then the select
     ' row (RowCount - 8) and seven more. Only LightBlue columns go to the intersection tool; with
-    ' CheckBox226 the row gets how many numbers differ from TextBox41 in 0..3 places and the
-    ' digits ranked by count.
+    ' CheckBox226 the row's last column gets how many numbers equal TextBox41 (the counts for 1..3
+    ' places and the ranked digits fall past the grid's seven columns).
     <Fact> Public Sub J81_选中列送交集工具()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
