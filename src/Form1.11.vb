@@ -66,7 +66,7 @@ Partial Public Class Form1
                 ' Copies column 0 of the selected rows, one per line.
                 sb.AppendLine(.SelectedRows(i).Cells(0).Value)
             Next
-            My.Computer.Clipboard.SetText(sb.ToString)
+            If sb.Length > 0 Then My.Computer.Clipboard.SetText(sb.ToString)
         End With
     End Sub
     Private Sub Button179_Click(sender As Object, e As EventArgs) Handles Button179.Click, Button186.Click, Button185.Click, Button184.Click, Button183.Click, Button189.Click, Button190.Click, Button188.Click, Button187.Click, Button192.Click, Button194.Click, Button193.Click, Button191.Click, Button199.Click, Button200.Click, Button198.Click, Button197.Click, Button195.Click, Button84.Click, Button40.Click
@@ -294,8 +294,8 @@ Partial Public Class Form1
                 ' request.
                 Application.DoEvents()
             Next
-            ' Sorts by the rate text in 出现次数, then renumbers 序号 to match the new order.
-            view.Sort(view.Columns("出现次数"), System.ComponentModel.ListSortDirection.Descending)
+            ' Sorts by the rate in 出现次数, read as a number, then renumbers 序号 to match the new order.
+            view.Sort(Comparer(Of Object).Create(Function(a, b) Double.Parse(CStr(DirectCast(b, DataGridViewRow).Cells("出现次数").Value).TrimEnd("%"c)).CompareTo(Double.Parse(CStr(DirectCast(a, DataGridViewRow).Cells("出现次数").Value).TrimEnd("%"c)))))
             For id = 0 To view.RowCount - 1
                 view("序号", id).Value = id + 1
             Next

@@ -191,6 +191,11 @@ Public Class 控件Tests
                     f.Button66.PerformClick()
                     Dim 剪 = Clipboard.GetText.Split({vbCrLf, vbLf}, StringSplitOptions.None)
                     Assert.Equal({"", "12", "56"}, 剪.OrderBy(Function(s) s).ToArray)
+                    ' With no row selected there is nothing to copy.
+                    g.ClearSelection()
+                    Clipboard.SetText("-")
+                    f.Button66.PerformClick()
+                    Assert.Equal("-", Clipboard.GetText)
                 End Sub)
     End Sub
 
