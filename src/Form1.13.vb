@@ -70,10 +70,9 @@ Partial Public Class Form1
             If lst计划历史.Count = 0 Then
                 lst计划历史.Add(期号)
             Else
-                ' Compares the text before the first "期". If neither entry contains "期", the whole
-                ' strings must match for the last entry to be replaced rather than a new one
-                ' appended.
-                If lst计划历史.Last.Split("期")(0) = 期号.Split("期")(0) Then
+                ' Compares the period range before the first ":", so an edit within the same
+                ' period replaces the last entry rather than appending a new one.
+                If lst计划历史.Last.Split(":")(0) = 期号.Split(":")(0) Then
                     lst计划历史(lst计划历史.Count - 1) = 期号
                 Else
                     lst计划历史.Add(期号)
@@ -220,10 +219,10 @@ Partial Public Class Form1
                     .Rows.Add(.RowCount + 1, 转换序列(i))
                 Next
 
+                GroupBox138.Text = "共" + CStr(.RowCount)
+
                 ' With no rows this index is -1, which throws; the rows already added stay.
                 .FirstDisplayedScrollingRowIndex = .RowCount - 1
-
-                GroupBox138.Text = "共" + CStr(.RowCount)
 
             End With
 
@@ -293,9 +292,9 @@ Partial Public Class Form1
                 Dim 实际号码 As String
                 Dim 过滤中出次数 As Integer = 0
 
-                ' Checks the last 条件检测次数 draws. 找到次数 and 未找到次数 reset on the opposite outcome, so
-                ' after the loop they hold the length of the trailing streak.
-                For k = dgv奖号.RowCount - 条件检测次数 To dgv奖号.RowCount - 1
+                ' Checks the last 条件检测次数 draws, or all of them if there are fewer. 找到次数 and 未找到次数
+                ' reset on the opposite outcome, so after the loop they hold the length of the trailing streak.
+                For k = Math.Max(0, dgv奖号.RowCount - 条件检测次数) To dgv奖号.RowCount - 1
 
                     实际号码 = dgv奖号.Rows(k).Cells(1).Value.ToString
 

@@ -112,6 +112,9 @@ Public Class 开奖Tests
                         f.数据尾部.Text = "1234"
                         f.TextBox146.Text = "4567 1111"
                         Assert.Equal("004 庄 004:12342个 1位推)</font>" & 分隔 & 分隔, f.TextBox141.Text)
+                        ' An edit within the same issue replaces the plan line.
+                        f.TextBox146.Text = "4567 1111 2222"
+                        Assert.Equal("004 庄 004:12343个 1位推)</font>" & 分隔 & 分隔, f.TextBox141.Text)
                         Assert.Equal(3, f.周期开始)
                         Assert.Equal(3, f.周期结束)
                     End Using

@@ -162,6 +162,10 @@ Public Class 过滤Tests
                     f.Button446.PerformClick()
                     Assert.Equal({"5678"}, 结果())
                     Assert.Equal("共1", f.GroupBox139.Text)
+                    ' More draws asked for than there are: the three there are checked, no streak is 5 long.
+                    f.NumericUpDown302.Value = 5
+                    f.Button446.PerformClick()
+                    Assert.Empty(结果())
                 End Sub)
     End Sub
 End Class
