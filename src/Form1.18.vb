@@ -175,6 +175,7 @@ Partial Public Class Form1
             For i As Integer = 0 To str.Length - 1
                 If My.Computer.FileSystem.GetFileInfo(str(i)).Extension <> ".txt" Then
                     MsgBox("不是有效的大底文件，请重新拖入", )
+                    Continue For
                 End If
                 ' Dropped files are decoded as GB2312, while files opened through OpenFileDialog6
                 ' use the system default code page.

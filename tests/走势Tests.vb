@@ -69,7 +69,7 @@ Public Class 走势Tests
         End Try
     End Sub
 
-    ' A file not ending in .txt gets the message and is read all the same.
+    ' A file not ending in .txt gets the message and is skipped.
     <Fact> Public Sub J75_拖入大底文件()
         Dim a = 临时文件(".txt", "5678 1234")
         Dim b = 临时文件(".dat", "0000")
@@ -82,7 +82,7 @@ Public Class 走势Tests
                         Assert.Equal(DragDropEffects.All, e.Effect)
                         GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.dgv大底走势导入, {e})
                         Assert.Equal({"不是有效的大底文件，请重新拖入"}, 界面.消息)
-                        Assert.Equal({New String() {"1", Path.GetFileName(a), "1234 5678", "2"}, New String() {"2", Path.GetFileName(b), "0000", "1"}}, 行(f.dgv大底走势导入, 0, 1, 2, 3))
+                        Assert.Equal({New String() {"1", Path.GetFileName(a), "1234 5678", "2"}}, 行(f.dgv大底走势导入, 0, 1, 2, 3))
                     End Sub)
         Finally
             删(a, b)
