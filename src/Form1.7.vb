@@ -332,6 +332,10 @@ Partial Public Class Form1
                         tt0 += 1
                     End If
                 Next
+            Else
+                For myI = 0 To lstn.Count - 1
+                    lstb(myI) += lstn(myI)
+                Next
             End If
         End If
 
@@ -2562,12 +2566,13 @@ Partial Public Class Form1
                     tt0 += 1
                 End If
             Next
-            ' Split with no arguments breaks on whitespace. Each token must be unique, since Add
-            ' throws on a repeated key.
+            ' Split with no arguments breaks on whitespace. A repeated token is added only once.
             tmp5 = TextBox50.Text.Split
             dic.Clear()
             For myI = 0 To tmp5.Length - 1
-                dic.Add(tmp5(myI), 0)
+                If Not dic.ContainsKey(tmp5(myI)) Then
+                    dic.Add(tmp5(myI), 0)
+                End If
             Next
             ' The whole of lst, joined without separators, is looked up among those tokens. The
             ' two messages differ only in the suffix string.

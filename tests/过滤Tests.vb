@@ -134,6 +134,10 @@ Public Class 过滤Tests
                     f.Button58.PerformClick()
                     Assert.Equal("满足:0,失败:1,连错:1", f.Label546.Text)
                     Assert.Equal(Drawing.Color.Red, f.dgv过滤记录.Rows(0).DefaultCellStyle.BackColor)
+                    ' Shown by type, the results hold empty lines between the types.
+                    f.CheckBox67.Checked = True
+                    f.Button58.PerformClick()
+                    Assert.Equal("满足:0,失败:1,连错:1", f.Label546.Text)
                 End Sub)
     End Sub
 
