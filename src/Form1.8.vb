@@ -172,7 +172,7 @@ Partial Public Class Form1
             s = e.Data.GetData(DataFormats.FileDrop)
             With dgv交集工具
                 For t As Integer = 0 To s.Length - 1
-                    If My.Computer.FileSystem.GetFileInfo(s(t)).Extension <> ".sai" Then MsgBox("该软件不支持该文件")
+                    If My.Computer.FileSystem.GetFileInfo(s(t)).Extension <> ".sai" Then MsgBox("该软件不支持该文件") : Continue For
                     ' Read as GB2312 whatever the system code page is.
                     txt = My.Computer.FileSystem.ReadAllText(s(t), System.Text.Encoding.GetEncoding("GB2312"))
                     num = 返回数字数组(True, txt, StringResources.StringTable.GetString(64616))

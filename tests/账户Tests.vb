@@ -53,6 +53,12 @@ Public Class 账户Tests
                         拖放(f.dgv交集工具, {文件(5)})
                         Assert.Equal(6, f.dgv交集工具.RowCount)
                         Assert.Single(界面.消息)
+                        ' A file that is not .sai gets the message and is skipped.
+                        Dim txt = Path.Combine(目录, "d.txt")
+                        File.WriteAllText(txt, "012")
+                        拖放(f.dgv交集工具, {txt})
+                        Assert.Equal(6, f.dgv交集工具.RowCount)
+                        Assert.Equal("该软件不支持该文件", 界面.消息.Last)
                     Finally
                         界面.设付费(用户, False)
                         退出()
