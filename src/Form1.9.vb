@@ -316,7 +316,7 @@ Partial Public Class Form1
 	End Sub
 
 	Private Sub dgv交集工具_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv交集工具.CellClick
-		If e.ColumnIndex = 0 OrElse e.ColumnIndex = 1 Then
+		If e.RowIndex >= 0 AndAlso (e.ColumnIndex = 0 OrElse e.ColumnIndex = 1) Then
 			' Rows are added with the marker in columns 0 and 1, so they start marked and a click
 			' toggles the mark off and on.
 			If CStr(dgv交集工具(e.ColumnIndex, e.RowIndex).Value) = StringResources.StringTable.GetString(64322) Then

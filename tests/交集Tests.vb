@@ -99,6 +99,9 @@ Public Class 交集Tests
                     f.Button588.PerformClick()
                     Assert.Equal(New Object() {"", "√", "√", "√", ""}, 列(f.dgv交集工具, 0))
                     Assert.Equal({"操作已完成 ，请到交集工具查看！"}, 界面.消息)
+                    ' A click on the column header (row -1, as .NET reports it) marks nothing.
+                    GetType(Form1).GetMethod("dgv交集工具_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.dgv交集工具, New DataGridViewCellEventArgs(0, -1)})
+                    Assert.Equal(New Object() {"", "√", "√", "√", ""}, 列(f.dgv交集工具, 0))
                 End Sub)
     End Sub
 
