@@ -36,6 +36,9 @@ Public Class 大底参数统计
                 lists标记大底.Add(ck.Text)
             End If
         Next
+        For p = TabControl1.TabPages.Count - 1 To 0 Step -1
+            TabControl1.TabPages(p).Dispose()
+        Next
         TabControl1.TabPages.Clear()
         Dim st As Integer, dgv As DataGridView, Adding字符() As String
         For j = 0 To lists标记大底.Count - 1
@@ -66,6 +69,7 @@ Public Class 大底参数统计
             TabControl1.TabPages(TabControl1.TabPages.Count - 1).Controls.Add(dgv)
             '每次添加一个TABPAGE，就添加一个DATAGRIDVIEW
             Dim 方式 As String = lists标记大底(j)
+            起始位 = CInt(NumericUpDown1.Value) - 1 : 截止位 = CInt(NumericUpDown2.Value) - 1
             多行的范围.Clear() : mlists.Clear() : mlists2.Clear() : mlists3.Clear()
             dgv开奖号码 = Form1.dgv交集工具
             多行的号码.Clear()
@@ -326,6 +330,7 @@ Public Class 大底参数统计
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim dgv As New DataGridView, i As Integer, j As Integer, lists As New List(Of String), lists行 As New List(Of String)
+        If TabControl1.SelectedTab Is Nothing Then Return
         dgv = DirectCast(TabControl1.SelectedTab.Controls(0), DataGridView)
         With dgv
             For i = 0 To .RowCount - 1
@@ -344,6 +349,7 @@ Public Class 大底参数统计
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim dgv As New DataGridView, i As Integer
         Dim lists As New List(Of String)
+        If TabControl1.SelectedTab Is Nothing Then Return
         dgv = DirectCast(TabControl1.SelectedTab.Controls(0), DataGridView)
         ' Stops before the last row, which is the "出现次数" summary, so only per-draw ranges are
         ' copied. Rows.Count - 2 is right because the grid has no new-row placeholder.
@@ -366,9 +372,10 @@ Public Class 大底参数统计
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim dgv As New DataGridView, i As Integer
         Dim lists As New List(Of String)
+        If TabControl1.SelectedTab Is Nothing Then Return
         dgv = DirectCast(TabControl1.SelectedTab.Controls(0), DataGridView)
         ' The loop runs exactly once, on the summary row's range.
-        For i = dgv.Rows.Count - 2 To dgv.Rows.Count - 2
+        For i = dgv.Rows.Count - 1 To dgv.Rows.Count - 1
             lists.Add(dgv.Rows(i).Cells(2).Value.ToString)
         Next
         If lists.Count > 0 Then My.Computer.Clipboard.SetText(Join(lists.ToArray, vbCrLf))

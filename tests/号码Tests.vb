@@ -295,6 +295,13 @@ Public Class 号码Tests
                         For Each g In {g1, g2}
                             Assert.Equal({"类型", "结果", "范围"}, g.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray)
                         Next
+                        ' A run rebuilds the tabs; the 类型 tab after 跨度 keeps the range 1-12, though 跨度 cuts its own to 1-10.
+                        d.CheckBox24.Checked = True
+                        d.NumericUpDown2.Value = 12
+                        d.Button1.PerformClick()
+                        Assert.True(g1.IsDisposed)
+                        Dim g3 = 表("类型")
+                        Assert.Equal(12, CStr(g3.Rows(g3.RowCount - 1).Cells(2).Value).Split("-"c).Length)
                     Finally
                         界面.设付费("tnum", False)
                         ' Signed out again, so the next Form1's login, closed, starts the free edition.

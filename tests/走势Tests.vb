@@ -177,6 +177,10 @@ Public Class 走势Tests
                         f.dgv交集工具.Rows.Add("开奖号码", "", "", "第2期", "1357-2468", "")
                         d.CheckBox14.Checked = True
                         d.NumericUpDown2.Value = 3
+                        ' Before any run there is no tab: the copy buttons copy nothing.
+                        Clipboard.SetText("-")
+                        d.Button2.PerformClick() : d.Button3.PerformClick() : d.Button4.PerformClick()
+                        Assert.Equal("-", Clipboard.GetText)
                         界面.设付费("ttrend", True)
                         d.Button1.PerformClick()
                         Dim g = CType(d.TabControl1.SelectedTab.Controls(0), DataGridView)
@@ -190,8 +194,9 @@ Public Class 走势Tests
                         Assert.Equal("第1期" & vbTab & "380" & vbCrLf & "6012345789" & vbCrLf, Clipboard.GetText)
                         d.Button3.PerformClick()
                         Assert.Equal("380" & vbCrLf & "601", Clipboard.GetText)
+                        ' Button4 copies the summary row's range.
                         d.Button4.PerformClick()
-                        Assert.Equal("601", Clipboard.GetText)
+                        Assert.Equal("013-012-012-012", Clipboard.GetText)
                     Finally
                         界面.设付费("ttrend", False)
                         用户登录.成功用户名 = ""
