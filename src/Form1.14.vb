@@ -144,7 +144,7 @@ Partial Public Class Form1
                 If Not dic结果.ContainsKey(号码) Then lst缺少.Add(号码)
             Next
         End With
-        My.Computer.Clipboard.SetText(Join(lst缺少.ToArray, StringResources.StringTable.GetString(64798)))
+        If lst缺少.Count > 0 Then My.Computer.Clipboard.SetText(Join(lst缺少.ToArray, StringResources.StringTable.GetString(64798)))
     End Sub
 
     Private Sub TextBox135_TextChanged(sender As Object, e As EventArgs)

@@ -187,6 +187,10 @@ Public Class 结果Tests
                     Assert.Equal("1234)</font>9999", Clipboard.GetText)
                     f.Button464.PerformClick()
                     Assert.Equal("111122221111", Clipboard.GetText)
+                    ' No condition missing from the results: nothing to copy.
+                    f.dgv条件提取.Rows.Clear()
+                    f.Button464.PerformClick()
+                    Assert.Equal("111122221111", Clipboard.GetText)
                 End Sub)
     End Sub
 
