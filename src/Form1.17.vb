@@ -21,8 +21,7 @@ Partial Public Class Form1
         With dgv
             Dim tmp = My.Computer.Clipboard.GetText()
             Dim strs = 返回数字数组(True, tmp, False)
-            Dim UBS4 As Integer = strs.Length - 1
-            For i As Integer = 0 To UBS4
+            For i As Integer = 0 To strs.Length - 1
                 If 免费版 Then
                     ' The limit is checked before each add, so rows added before the message stay
                     ' in the grid.
@@ -44,8 +43,7 @@ Partial Public Class Form1
         With dgv
             Dim tmp = My.Computer.Clipboard.GetText()
             Dim strs = 返回数字数组(True, tmp, "对比组")
-            Dim UBS4 As Integer = strs.Length - 1
-            For i As Integer = 0 To UBS4
+            For i As Integer = 0 To strs.Length - 1
                 If 免费版 Then
                     ' The limit only applies to groups whose caption contains 对比组.
                     If group.Text.Contains("对比组") Then

@@ -64,9 +64,9 @@ Partial Public Class Form1
             ' OpenSubKey returns Nothing and the next call throws; the same happens when write
             ' access is denied. The empty Catch swallows both, so Load goes on without setting the
             ' value.
-            Dim svk = My.Computer.Registry.LocalMachine.OpenSubKey(StringTable.GetString(63554), True).OpenSubKey(StringTable.GetString(63574), True).OpenSubKey(StringTable.GetString(63596), True).OpenSubKey(StringTable.GetString(63614), True).OpenSubKey(StringTable.GetString(63646), True).OpenSubKey(StringTable.GetString(63666), True)
-            svk.SetValue(StringTable.GetString(63682), 0)
-            svk = Nothing
+            Dim 注册表键 = My.Computer.Registry.LocalMachine.OpenSubKey(StringTable.GetString(63554), True).OpenSubKey(StringTable.GetString(63574), True).OpenSubKey(StringTable.GetString(63596), True).OpenSubKey(StringTable.GetString(63614), True).OpenSubKey(StringTable.GetString(63646), True).OpenSubKey(StringTable.GetString(63666), True)
+            注册表键.SetValue(StringTable.GetString(63682), 0)
+            注册表键 = Nothing
         Catch ex As Exception
         End Try
 
@@ -81,27 +81,27 @@ Partial Public Class Form1
         '库号，控件的值
 
 #Region " 和值下拉组合 参数混淆"
-        Dim sddd() As String = 组合(StringTable.GetString(63704).ToCharArray, 4)
+        Dim 组合表() As String = 组合(StringTable.GetString(63704).ToCharArray, 4)
         ' Each ComboBox gets its own copy of the array. Bound to the same instance, they would
         ' share one CurrencyManager, and picking in one box would change the others.
-        ComboBox26.DataSource = sddd.Clone '加入列表
+        ComboBox26.DataSource = 组合表.Clone '加入列表
         ' lsl collects the results of 组合 for sizes 1 to 5, in that order.
         Dim lsl As New List(Of String) '复制备用
         Dim lsh As New List(Of String)
         For index = 1 To 5
-            sddd = 组合(StringTable.GetString(63704).ToCharArray, index)
-            For index2 = 0 To sddd.Length - 1
-                lsl.Add(sddd(index2))
+            组合表 = 组合(StringTable.GetString(63704).ToCharArray, index)
+            For index2 = 0 To 组合表.Length - 1
+                lsl.Add(组合表(index2))
             Next
         Next
 
-        sddd = lsl.ToArray
-        ComboBox4.DataSource = sddd.Clone
-        ComboBox6.DataSource = sddd.Clone
-        ComboBox27.DataSource = sddd.Clone
+        组合表 = lsl.ToArray
+        ComboBox4.DataSource = 组合表.Clone
+        ComboBox6.DataSource = 组合表.Clone
+        ComboBox27.DataSource = 组合表.Clone
 
         '必出
-        sddd = {StringTable.GetString(35444), StringTable.GetString(63718), StringTable.GetString(63736), StringTable.GetString(63756), StringTable.GetString(63774), StringTable.GetString(63792), StringTable.GetString(63810), StringTable.GetString(63828)}
+        组合表 = {StringTable.GetString(35444), StringTable.GetString(63718), StringTable.GetString(63736), StringTable.GetString(63756), StringTable.GetString(63774), StringTable.GetString(63792), StringTable.GetString(63810), StringTable.GetString(63828)}
 #End Region
 
 #Region "快速选择N个号组合"
@@ -110,15 +110,15 @@ Partial Public Class Form1
         ' lsl is reused here and refilled with sizes 1 to 9, while lsh holds sizes 1 to 5.
         lsl.Clear()
         For index = 1 To 9
-            sddd = 组合(StringTable.GetString(63866).ToCharArray, index)
-            lsl.AddRange(sddd)
+            组合表 = 组合(StringTable.GetString(63866).ToCharArray, index)
+            lsl.AddRange(组合表)
 
 
         Next
         lsh.Clear()
         For index = 1 To 5
-            sddd = 组合(StringTable.GetString(18412).ToCharArray, index)
-            lsh.AddRange(sddd)
+            组合表 = 组合(StringTable.GetString(18412).ToCharArray, index)
+            lsh.AddRange(组合表)
         Next
         For index = 0 To plt.Length - 1
 
@@ -126,14 +126,14 @@ Partial Public Class Form1
             ' Every control from 找控件组 must be a ComboBox, or CType throws here.
             If CType(plt(index), ComboBox).Items.Contains(StringTable.GetString(2738)) = True Then
 
-                Dim YYY0 As String = plt(index).Tag
-                If YYY0 = StringTable.GetString(8286) Then
+                Dim 标记 As String = plt(index).Tag
+                If 标记 = StringTable.GetString(8286) Then
                     CType(plt(index), ComboBox).Items.Clear()
                     ' Each box is bound to a new List for the same reason as the Clone calls
                     ' above.
                     CType(plt(index), ComboBox).DataSource = New List(Of String)(lsh)
 
-                ElseIf YYY0 = StringTable.GetString(2770) Then
+                ElseIf 标记 = StringTable.GetString(2770) Then
                     CType(plt(index), ComboBox).Items.Clear()
                     CType(plt(index), ComboBox).DataSource = New List(Of String)(lsl)
 
@@ -220,7 +220,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CheckForUpdate()
-        Dim sdfsdf As String
+        Dim 服务器版本 As String
         Dim 超时 As New Threading.Thread(AddressOf ExitAfterDelay)
 
         Dim http As New UpdateHelper.返回网页源码
@@ -245,9 +245,9 @@ Partial Public Class Form1
                 End If
             End With
             Try
-                sdfsdf = http.返回网页源码(StringTable.GetString(63992), Encoding.UTF8)
+                服务器版本 = http.返回网页源码(StringTable.GetString(63992), Encoding.UTF8)
 
-                If IsNumeric(sdfsdf) AndAlso CDbl(sdfsdf.Substring(0, 3)) > CDbl(FileVersionInfo.GetVersionInfo(Application.StartupPath & StringTable.GetString(64080)).FileVersion.Substring(0, 3)) Then
+                If IsNumeric(服务器版本) AndAlso CDbl(服务器版本.Substring(0, 3)) > CDbl(FileVersionInfo.GetVersionInfo(Application.StartupPath & StringTable.GetString(64080)).FileVersion.Substring(0, 3)) Then
                     ' This exits the whole process from the worker thread, so Load never reaches
                     ' the login.
                     Process.Start(Application.StartupPath & StringTable.GetString(63940))
