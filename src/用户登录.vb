@@ -84,7 +84,7 @@ Public Class 用户登录
     End Sub
 
     ' A page taken out of TabControl1 leaves the selected place to the next page, which Mono does not
-    ' show (J4d keeps tab 3 alone): the selected page is selected afresh, so it shows.
+    ' show (the phone-binding menu keeps tab 3 alone): the selected page is selected afresh, so it shows.
     Private Sub TabControl1_ControlRemoved(sender As Object, e As ControlEventArgs) Handles TabControl1.ControlRemoved
         Dim i = TabControl1.SelectedIndex
         If i < TabControl1.TabCount Then TabControl1.SelectedIndex = -1 : TabControl1.SelectedIndex = i

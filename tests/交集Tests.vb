@@ -3,9 +3,8 @@ Imports System.Reflection
 Imports System.Text
 
 ''' <summary>
-''' The condition groups' paste/add buttons (J9, J10) and the intersection tool of TabPage3:
-''' importing .xtxt files (J26), marking rows (J29), checking a number (J30), exporting marked
-''' rows (J35) and sending the result on (J37, J38).
+''' The condition groups' paste/add buttons and the intersection tool of TabPage3: importing
+''' .xtxt files, marking rows, checking a number, exporting marked rows and sending the result on.
 ''' </summary>
 Public Class 交集Tests
 
@@ -33,7 +32,7 @@ Public Class 交集Tests
     End Function
 
     ' Whitespace-separated pieces, kept whole and sorted (the separator ST(64898) is hidden: "").
-    <Fact> Public Sub J9_粘贴号码组()
+    <Fact> Public Sub 粘贴号码组()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim g = 胆码组(f)
@@ -46,7 +45,7 @@ Public Class 交集Tests
     End Sub
 
     ' Digit runs of the group's text box, sorted; the box is cleared.
-    <Fact> Public Sub J10_输入框加行()
+    <Fact> Public Sub 输入框加行()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim g = 胆码组(f)
@@ -61,7 +60,7 @@ Public Class 交集Tests
 
     ' Each file one row: serial, name, its digit runs sorted and joined by " ", count. The free
     ' edition stops at 5 rows with a message.
-    <Fact> Public Sub J26_导入xtxt文件_免费版限五行()
+    <Fact> Public Sub 导入xtxt文件_免费版限五行()
         Dim 目录 = Path.Combine(Path.GetTempPath, "交集Tests_" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(目录)
         Dim a = Path.Combine(目录, "a.xtxt"), b = Path.Combine(目录, "b.xtxt")
@@ -90,7 +89,7 @@ Public Class 交集Tests
 
     ' The CellClick toggle uses the hidden marker ST(64322) (""), so only Button588 is tested:
     ' "√" in column 0 for rows NumericUpDown71..70 (1-based), "" elsewhere.
-    <Fact> Public Sub J29_按行号勾选()
+    <Fact> Public Sub 按行号勾选()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     交集行(f, "1", "2", "3", "4", "5")
@@ -107,7 +106,7 @@ Public Class 交集Tests
 
     ' Typing a 星数-long number in TextBox41 checks every row: a hit is the whole number as one
     ' token between , > [ ] | { } and spaces. Label545: hits, misses, longest miss run (joiners hidden: "").
-    <Fact> Public Sub J30_输入号码查各行是否命中()
+    <Fact> Public Sub 输入号码查各行是否命中()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     交集行(f, "1234,5678", "5678 1234", "5678", "[1234]", "12345")
@@ -125,7 +124,7 @@ Public Class 交集Tests
     ' TextBox29 goes to the plan box; the caption counts its whitespace-separated pieces. The plan
     ' box's TextChanged plans on the draws, so one draw is added as a load leaves it (with none it
     ' throws and Button457's Try ends the job early).
-    <Fact> Public Sub J37_结果送到计划页()
+    <Fact> Public Sub 结果送到计划页()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.dgv奖号.Rows.Add("2024001", "12345")
@@ -138,8 +137,8 @@ Public Class 交集Tests
                 End Sub)
     End Sub
 
-    ' TextBox29's numbers, sorted, go to TabPage25 and are converted as J43 does.
-    <Fact> Public Sub J38_结果送到PK10转换()
+    ' TextBox29's numbers, sorted, go to TabPage25 and are converted as the PK10 conversion does.
+    <Fact> Public Sub 结果送到PK10转换()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage3
@@ -156,7 +155,7 @@ Public Class 交集Tests
     ' Each row marked in column 0 goes to {folder}{serial} (the parts around the serial are
     ' hidden: ""), its digit runs sorted and joined by "" (hidden). Row 3's file is named by row
     ' 3's serial, not by the serial of the row at its place among the marked ones.
-    <Fact> Public Sub J35_勾选行各存一个文件()
+    <Fact> Public Sub 勾选行各存一个文件()
         Dim 目录 = Path.Combine(Path.GetTempPath, "交集Tests_" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(目录)
         Dim 前缀 = Path.Combine(目录, "x")

@@ -13,7 +13,7 @@ Public Class 号码Tests
         Next
     End Sub
 
-    <Fact> Public Sub J27_粘贴大底到交集工具()
+    <Fact> Public Sub 粘贴大底到交集工具()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage3
@@ -27,7 +27,7 @@ Public Class 号码Tests
     End Sub
 
     ' 求交集's bounds count the lists a number is missing from: 0 to n-1 keeps every number.
-    <Fact> Public Sub J31_选中行的交集()
+    <Fact> Public Sub 选中行的交集()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     交集行(f, {"√", "√", "1234 5678 1111"}, {"√", "√", "1234 5678 2222"}, {"√", "√", "1234 3333"}, {"", "√", "9999"})
@@ -45,7 +45,7 @@ Public Class 号码Tests
     ' Marked rows within NumericUpDown59..58 misses, the others strictly, then both strictly. The
     ' licence stand-in refuses, so the program drops a random part: the kept part must be a
     ' non-empty subset of {1234, 5678}.
-    <Fact> Public Sub J32_带容错的交集()
+    <Fact> Public Sub 带容错的交集()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     交集行(f, {"√", "√", "1234 5678"}, {"√", "√", "1234 9999"}, {"√", "", "1234 5678"})
@@ -59,7 +59,7 @@ Public Class 号码Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J33_分组交集()
+    <Fact> Public Sub 分组交集()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     交集行(f, {"√", "", "1234 5678 1111"}, {"√", "", "1234 5678 2222"}, {"√", "", "1234 3333"}, {"√", "", "5678"}, {"√", "", "7777"})
@@ -75,7 +75,7 @@ Public Class 号码Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J34_连续错误交集()
+    <Fact> Public Sub 连续错误交集()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     交集行(f, {"√", "", "1234 5678 1111"}, {"√", "", "1234 5678 2222"}, {"√", "", "1234 3333"})
@@ -88,7 +88,7 @@ Public Class 号码Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J36_结果转组选和直选()
+    <Fact> Public Sub 结果转组选和直选()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage3
@@ -104,7 +104,7 @@ Public Class 号码Tests
     End Sub
 
     ' Whole numbers ranked by count; CheckBox43 puts ties in ascending order, else descending.
-    <Fact> Public Sub J40_号码频次排序()
+    <Fact> Public Sub 号码频次排序()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage5
@@ -121,7 +121,7 @@ Public Class 号码Tests
     End Sub
 
     ' Digits ranked by count, ties ascending (CheckBox43); CheckBox145 adds the counts and re-runs.
-    <Fact> Public Sub J41_大底单码排序列表()
+    <Fact> Public Sub 大底单码排序列表()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage5
@@ -138,7 +138,7 @@ Public Class 号码Tests
     End Sub
 
     ' Numbers with a repeated digit are dropped; digit d becomes "0d", 0 becomes "10".
-    <Fact> Public Sub J43_PK10格式转换()
+    <Fact> Public Sub PK10格式转换()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage5
@@ -154,7 +154,7 @@ Public Class 号码Tests
 
     ' No job fills dgv大底拼接 here (the paste needs the hidden ComboBox4 patterns), so rows are
     ' put in directly.
-    <Fact> Public Sub J50_删除和清空拼接行()
+    <Fact> Public Sub 删除和清空拼接行()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage1
@@ -174,7 +174,7 @@ Public Class 号码Tests
 
     ' Group form of the result with its complement among the 715 group numbers, then straight form
     ' with its complement among the 10000 numbers.
-    <Fact> Public Sub J70_结果转换与补集()
+    <Fact> Public Sub 结果转换与补集()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage11
@@ -194,7 +194,7 @@ Public Class 号码Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J76J78_粘贴合并大底后统计走势()
+    <Fact> Public Sub 粘贴合并大底后统计走势()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     ' 5 stars: the draws are read whole (4 stars picks positions from ComboBox26,
@@ -218,7 +218,7 @@ Public Class 号码Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J77_删除和清空走势大底()
+    <Fact> Public Sub 删除和清空走势大底()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage40
@@ -240,7 +240,7 @@ Public Class 号码Tests
     ' row (RowCount - 8) and seven more. Only LightBlue columns go to the intersection tool; with
     ' CheckBox226 the row's last column gets how many numbers equal TextBox41 (the counts for 1..3
     ' places and the ranked digits fall past the grid's seven columns).
-    <Fact> Public Sub J81_选中列送交集工具()
+    <Fact> Public Sub 选中列送交集工具()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage40
@@ -266,7 +266,7 @@ Public Class 号码Tests
 
     ' 大底参数统计 stops in the free edition; paid (signed in through the billing stand-in) it builds
     ' one tab per ticked attribute from the draw rows of dgv交集工具.
-    <Fact> Public Sub J83_大底参数统计()
+    <Fact> Public Sub 生成大底参数统计()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim d As New 大底参数统计

@@ -15,9 +15,9 @@ Public Class 对话框Tests
         Loop
     End Sub
 
-    ' J16: double-click TextBox55 → 快速输入0到9 → ticked 1,3,5,7 → "1357" (TextBox58 gets the rest);
+    ' Double-click TextBox55 → 快速输入0到9 → ticked 1,3,5,7 → "1357" (TextBox58 gets the rest);
     ' Button17 then adds the pair to dgv多组分解式.
-    <Fact> Public Sub J16_快速输入0到9填框后加行()
+    <Fact> Public Sub 快速输入0到9填框后加行()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim 类型 As String = Nothing
@@ -41,9 +41,9 @@ Public Class 对话框Tests
                 End Sub)
     End Sub
 
-    ' J16: double-click TextBox105 → 快速输入不定位两码 → 01 and 12 ticked → "01,12". (Button165, the
+    ' Double-click TextBox105 → 快速输入不定位两码 → 01 and 12 ticked → "01,12". (Button165, the
     ' add, finds its grid by a hidden name, so it is not run here.)
-    <Fact> Public Sub J16_快速输入不定位两码填框()
+    <Fact> Public Sub 快速输入不定位两码填框()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim 类型 As String = Nothing
@@ -60,8 +60,8 @@ Public Class 对话框Tests
                 End Sub)
     End Sub
 
-    ' J4e: the 注册须知 menu opens 代理规则 modally, with that caption.
-    <Fact> Public Sub J4e_注册须知()
+    ' The 注册须知 menu opens 代理规则 modally, with that caption.
+    <Fact> Public Sub 注册须知()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim 类型 As String = Nothing, 标题 As String = Nothing

@@ -2,9 +2,9 @@ Imports System.Reflection
 Imports System.Drawing
 
 ''' <summary>
-''' Module1's control jobs through Form1: start and close, the condition files (J1, J2, J5, J8, J15),
-''' the group grids' buttons (J11-J14), TabPage4's tick buttons (J19), the intersection tool's
-''' grid and result box (J28, J36), the rule log (J73) and CheckBox12.
+''' Module1's control jobs through Form1: start and close, the condition files, the group
+''' grids' buttons, TabPage4's tick buttons, the intersection tool's grid and result box, the rule
+''' log and CheckBox12.
 ''' Application.StartupPath is the test host's folder; the tests delete the files they make there.
 ''' </summary>
 Public Class 控件Tests
@@ -49,7 +49,7 @@ Public Class 控件Tests
         End Try
     End Sub
 
-    <Fact> Public Sub J1J2_保存配置后更新数据恢复条件()
+    <Fact> Public Sub 保存配置后更新数据恢复条件()
         Dim 文件 = Path.Combine(Path.GetTempPath, "控件Tests_" & Guid.NewGuid.ToString("N") & ".txt")
         Try
             界面.运行(Sub()
@@ -86,7 +86,7 @@ Public Class 控件Tests
         End Try
     End Sub
 
-    <Fact> Public Sub J5_四五星切换重摆选项并各存设置()
+    <Fact> Public Sub 四五星切换重摆选项并各存设置()
         Dim 存 = {Application.StartupPath & "\条件\4星", Application.StartupPath & "\条件\5星"}
         Dim 组21 = Function(f As Form1) 找控件组(f.GroupBox21, "CheckBox").Select(Function(c) c.Text).ToArray
         Try
@@ -115,7 +115,7 @@ Public Class 控件Tests
         End Try
     End Sub
 
-    <Fact> Public Sub J8_记录按钮读回临时条件()
+    <Fact> Public Sub 记录按钮读回临时条件()
         Dim 临时 = Application.StartupPath & "\" & "TJ_ls.sai"
         Try
             界面.运行(Sub()
@@ -135,7 +135,7 @@ Public Class 控件Tests
         End Try
     End Sub
 
-    <Fact> Public Sub J11_删除选中行()
+    <Fact> Public Sub 删除选中行()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage10
@@ -158,7 +158,7 @@ Public Class 控件Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J12_清空要确认_取消不清()
+    <Fact> Public Sub 清空要确认_取消不清()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage10
@@ -176,7 +176,7 @@ Public Class 控件Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J13_复制选中行号码()
+    <Fact> Public Sub 复制选中行号码()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage9
@@ -199,7 +199,7 @@ Public Class 控件Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J14_下拉值写入选中行()
+    <Fact> Public Sub 下拉值写入选中行()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage9
@@ -216,7 +216,7 @@ Public Class 控件Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J15_读入本页预设()
+    <Fact> Public Sub 读入本页预设()
         ' Button51_Click's file: StartupPath & ST(65056) & TabPage.Text & ST(65072), the hidden parts "".
         Dim 预设 As String = Nothing
         Try
@@ -238,7 +238,7 @@ Public Class 控件Tests
         End Try
     End Sub
 
-    <Fact> Public Sub J19_一键全选与反选只动有字的框()
+    <Fact> Public Sub 一键全选与反选只动有字的框()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage4
@@ -254,7 +254,7 @@ Public Class 控件Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J28_交集工具删除选中与清空()
+    <Fact> Public Sub 交集工具删除选中与清空()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage3
@@ -277,7 +277,7 @@ Public Class 控件Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J36_复制结果框()
+    <Fact> Public Sub 复制结果框()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage3
@@ -288,7 +288,7 @@ Public Class 控件Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J73_双击记录跳到条件页_不留选中()
+    <Fact> Public Sub 双击记录跳到条件页_不留选中()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage11

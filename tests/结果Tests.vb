@@ -1,6 +1,6 @@
 ''' <summary>
-''' The result boxes' copy / paste / clear / save / send jobs of TabPage5 (J39, J42, J44), TabPage1
-''' (J54, J55), TabPage33 (J61, J62, J64-J67) and TabPage11 (J69, J71, J72).
+''' The result boxes' copy / paste / clear / save / send jobs of TabPage5, TabPage1, TabPage33 and
+''' TabPage11.
 ''' </summary>
 Public Class 结果Tests
 
@@ -21,7 +21,7 @@ Public Class 结果Tests
         Return g.Rows(i).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray
     End Function
 
-    <Fact> Public Sub J39_粘贴到交集值()
+    <Fact> Public Sub 粘贴到交集值()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage5
@@ -32,7 +32,7 @@ Public Class 结果Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J42_清空两框()
+    <Fact> Public Sub 清空两框()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage5
@@ -44,7 +44,7 @@ Public Class 结果Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J44_复制与清空尾盘框()
+    <Fact> Public Sub 复制与清空尾盘框()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage5
@@ -61,7 +61,7 @@ Public Class 结果Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J54_复制与保存金码框()
+    <Fact> Public Sub 复制与保存金码框()
         Dim 文件 = 临时文件(".xtxt")
         Try
             界面.运行(Sub()
@@ -80,8 +80,8 @@ Public Class 结果Tests
         End Try
     End Sub
 
-    ' No job fills dgv大底分割 here (J52 needs the hidden ComboBox27 positions), so its row is put in directly.
-    <Fact> Public Sub J55_金码与分割结果送往他页()
+    ' No job fills dgv大底分割 here (the split needs the hidden ComboBox27 positions), so its row is put in directly.
+    <Fact> Public Sub 金码与分割结果送往他页()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage1
@@ -113,7 +113,7 @@ Public Class 结果Tests
 
     ' CheckBox239 unticked: the clipboard is split on ComboBox74's text (its only item is hidden:
     ' "") and white space, in the order found; CheckBox151 clears the grid first.
-    <Fact> Public Sub J61_粘贴条件不排序()
+    <Fact> Public Sub 粘贴条件不排序()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage33
@@ -131,7 +131,7 @@ Public Class 结果Tests
     End Sub
 
     ' Button145 is shown once ComboBox74's choice changes; each file becomes one sorted row.
-    <Fact> Public Sub J62_导入条件文件()
+    <Fact> Public Sub 导入条件文件()
         Dim 文件 = 临时文件(".txt")
         Try
             File.WriteAllText(文件, "5678 1234" & vbCrLf & "9999")
@@ -152,7 +152,7 @@ Public Class 结果Tests
         End Try
     End Sub
 
-    <Fact> Public Sub J64_清空条件与结果()
+    <Fact> Public Sub 清空条件与结果()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage33
@@ -168,7 +168,7 @@ Public Class 结果Tests
 
     ' All results, the selected ones, and the conditions not among the results (their joiner
     ' ST(64798) is hidden: "").
-    <Fact> Public Sub J65_复制结果()
+    <Fact> Public Sub 复制结果()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage33
@@ -194,7 +194,7 @@ Public Class 结果Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J66_结果送交集工具()
+    <Fact> Public Sub 结果送交集工具()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage33
@@ -208,7 +208,7 @@ Public Class 结果Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J67_结果送走势页()
+    <Fact> Public Sub 结果送走势页()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage33
@@ -223,7 +223,7 @@ Public Class 结果Tests
                 End Sub)
     End Sub
 
-    <Fact> Public Sub J69_复制保存清空结果()
+    <Fact> Public Sub 复制保存清空结果()
         Dim 文件 = 临时文件(".xtxt")
         Try
             界面.运行(Sub()
@@ -250,7 +250,7 @@ Public Class 结果Tests
 
     ' The free edition leaves TextBox46 as it is; paid (signed in through the billing stand-in) it
     ' gets both boxes' digits ranked by count, CheckBox58 putting ties in ascending order.
-    <Fact> Public Sub J71_任选复式说明()
+    <Fact> Public Sub 任选复式说明()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Try
@@ -276,7 +276,7 @@ Public Class 结果Tests
 
     ' Button99 (TextBox50 → dgv大底拼接) is left out: it needs ComboBox4's positions, built from
     ' the hidden ST(63704).
-    <Fact> Public Sub J72_结果送往他页()
+    <Fact> Public Sub 结果送往他页()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage11

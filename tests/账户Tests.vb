@@ -27,9 +27,9 @@ Public Class 账户Tests
                 End Sub)
     End Sub
 
-    ' J25 free-edition limit: dropping six .sai files on dgv交集工具 adds five rows and then shows
+    ' The free-edition limit: dropping six .sai files on dgv交集工具 adds five rows and then shows
     ' the limit message (its text is hidden: ""); once a paid account signs in, the drop goes on.
-    <Fact> Public Sub J25_免费版限五行_付费后不限()
+    <Fact> Public Sub 免费版限五行_付费后不限()
         Const 用户 = "tacct付费"
         Dim 目录 = Path.Combine(Path.GetTempPath, "tacct_j25_" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(目录)
@@ -67,8 +67,8 @@ Public Class 账户Tests
                 End Sub)
     End Sub
 
-    ' J4c: 复制邀请码 puts the signed-in account's invitation code on the clipboard.
-    <Fact> Public Sub J4c_复制邀请码()
+    ' 复制邀请码 puts the signed-in account's invitation code on the clipboard.
+    <Fact> Public Sub 复制邀请码()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Try
@@ -83,9 +83,9 @@ Public Class 账户Tests
                 End Sub)
     End Sub
 
-    ' J4a, J4b, J4d: the account menus show 用户登录 on the recharge page (the server's answer),
+    ' The account menus show 用户登录 on the recharge page (the server's answer),
     ' the payment records page (none recorded), and the phone binding page alone.
-    <Fact> Public Sub J4abd_充值_付费记录_绑定手机号()
+    <Fact> Public Sub 充值_付费记录_绑定手机号()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim 登录 = BRITEREL.My.MyProject.Forms.用户登录
@@ -111,8 +111,8 @@ Public Class 账户Tests
                 End Sub)
     End Sub
 
-    ' J6: 获取公告 reads the notice the account server serves (stubs/StubServer/notice.txt).
-    <Fact> Public Sub J6_获取公告()
+    ' 获取公告 reads the notice the account server serves (stubs/StubServer/notice.txt).
+    <Fact> Public Sub 获取公告()
         界面.运行(Sub()
                     用户登录.公告 = ""
                     BRITEREL.My.MyProject.Forms.用户登录.获取公告()
@@ -120,9 +120,9 @@ Public Class 账户Tests
                 End Sub)
     End Sub
 
-    ' J7 against the licence stand-in, which always refuses: the filter runs to its end and the
+    ' The filter against the licence stand-in, which always refuses: it runs to its end and the
     ' unlicensed rule drops a random number of results (never all of them) from the 10000.
-    <Fact> Public Sub J7_过滤在授权拒绝时跑完()
+    <Fact> Public Sub 过滤在授权拒绝时跑完()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     ' The final stage finds its bounds panel by Tag = 星数 & "星"; that Tag is a

@@ -2,9 +2,9 @@ Imports System.Reflection
 Imports System.Drawing
 
 ''' <summary>
-''' The 大底 trend page (TabPage40): importing 大底 files by dialog and by drop (J74, J75), re-sorting
-''' the computed trends (J79), picking matrix columns (J80); and the form 大底参数统计: its settings
-''' file (J82) and copying its results (J84).
+''' The 大底 trend page (TabPage40): importing 大底 files by dialog and by drop, re-sorting the
+''' computed trends, picking matrix columns; and the form 大底参数统计: its settings file and
+''' copying its results.
 ''' </summary>
 Public Class 走势Tests
 
@@ -24,11 +24,12 @@ Public Class 走势Tests
         Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) 列.Select(Function(c) CStr(r.Cells(c).Value)).ToArray).ToArray
     End Function
 
-    ' The star switch saves and loads these (J5).
+    ' The star switch saves and loads these.
     Private Shared ReadOnly 星数设置 As String() = {Application.StartupPath & "\条件\4星", Application.StartupPath & "\条件\5星"}
 
-    ' A J78 run in 5-star mode (as the J76J78 test): 合并1 = {12345, 54321} hits draws 4, 5, 10 of 12,
-    ' 合并2 = {99999} the others; the last ten are counted. 合并1: miss run 2, rate 30; 合并2: 0, 70.
+    ' A trend statistics run in 5-star mode (as in 粘贴合并大底后统计走势): 合并1 = {12345, 54321}
+    ' hits draws 4, 5, 10 of 12, 合并2 = {99999} the others; the last ten are counted.
+    ' 合并1: miss run 2, rate 30; 合并2: 0, 70.
     ' ComboBox103 starts at 单元格遗漏, ascending: 合并2 then 合并1.
     Private Shared Function 走势(f As Form1) As DataGridView
         f.RadioButton2.Checked = True
@@ -49,7 +50,7 @@ Public Class 走势Tests
         Return f.dgv大底走势.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray
     End Function
 
-    <Fact> Public Sub J74_选文件导入大底()
+    <Fact> Public Sub 选文件导入大底()
         Dim a = 临时文件(".txt", "5678 1234")
         Dim b = 临时文件(".txt", "9999,0000" & vbCrLf & "1111")
         Try
@@ -70,7 +71,7 @@ Public Class 走势Tests
     End Sub
 
     ' A file not ending in .txt gets the message and is skipped.
-    <Fact> Public Sub J75_拖入大底文件()
+    <Fact> Public Sub 拖入大底文件()
         Dim a = 临时文件(".txt", "5678 1234")
         Dim b = 临时文件(".dat", "0000")
         Try
@@ -90,7 +91,7 @@ Public Class 走势Tests
     End Sub
 
     ' Each re-sort puts the rows in the new order and redraws the matrix columns in it.
-    <Fact> Public Sub J79_改排序方式重排走势()
+    <Fact> Public Sub 改排序方式重排走势()
         Try
             界面.运行(Sub()
                         Dim f = 界面.主窗体()
@@ -110,7 +111,7 @@ Public Class 走势Tests
     End Sub
 
     ' The matrix has ten period rows, then 大底 (RowCount - 8), 近四期 (RowCount - 7) and six stat rows.
-    <Fact> Public Sub J80_走势矩阵选列和复制()
+    <Fact> Public Sub 走势矩阵选列和复制()
         Try
             界面.运行(Sub()
                         Dim f = 界面.主窗体()
@@ -145,7 +146,7 @@ Public Class 走势Tests
 
     ' Button441 shows the form's default instance; Load reads and FormClosed writes
     ' \条件\config.ini (the default is 1).
-    <Fact> Public Sub J82_参数统计窗体保存设置()
+    <Fact> Public Sub 参数统计窗体保存设置()
         Dim 文件 = Application.StartupPath & "\条件\config.ini"
         Try
             界面.运行(Sub()
@@ -166,8 +167,8 @@ Public Class 走势Tests
         End Try
     End Sub
 
-    ' A J83 run (paid, as the J83 test) on two draws: 跨度 3 and 8, then 6 and 6.
-    <Fact> Public Sub J84_复制参数统计结果()
+    ' A statistics run (paid, as in 生成大底参数统计) on two draws: 跨度 3 and 8, then 6 and 6.
+    <Fact> Public Sub 复制参数统计结果()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     Dim d As New 大底参数统计

@@ -1,11 +1,11 @@
-' The filter 过滤 (J7 Button22, J68 Button58) and the condition test 条件检测 (J63 Button446).
+' The filter 过滤 (Button22, and Button58's check of one draw) and the condition test 条件检测 (Button446).
 ' Every filter run sets Panel2.Tag/Panel3.Tag to "4星"/"5星" first: the final stage finds the
 ' per-type bounds panel under Panel4 by that Tag, and the designer's Tags are hidden strings ("").
 ' The licence stand-in always refuses, so the unlicensed-copy rule drops a random part of the list
 ' (after section 3): results are checked as kept ⊆ rule, and the complement holds everything else.
 Public Class 过滤Tests
 
-    ' Runs J7 on a fresh 4-star Form1 after 设置 has enabled one rule.
+    ' Runs the filter on a fresh 4-star Form1 after 设置 has enabled one rule.
     Private Shared Function 过滤(设置 As Action(Of Form1)) As Form1
         Dim f = 界面.主窗体()
         f.Panel2.Tag = "4星" : f.Panel3.Tag = "5星"
@@ -31,7 +31,7 @@ Public Class 过滤Tests
         Assert.Equal(页, CInt(f.dgv过滤记录.Rows(0).Tag))
     End Sub
 
-    <Fact> Public Sub J7默认过滤_许可拒绝时随机删减仍留号码()
+    <Fact> Public Sub 默认过滤_许可拒绝时随机删减仍留号码()
         界面.运行(Sub()
                     Dim f = 过滤(Sub(x)
                                    End Sub)
@@ -117,8 +117,8 @@ Public Class 过滤Tests
                 End Sub)
     End Sub
 
-    ' J68: Button58 runs the filter, then checks the one draw in TextBox94 against each rule row.
-    <Fact> Public Sub J68单注兑奖_满足与失败()
+    ' Button58 runs the filter, then checks the one draw in TextBox94 against each rule row.
+    <Fact> Public Sub 单注兑奖_满足与失败()
         界面.运行(Sub()
                     Dim f = 过滤(Sub(x)
                                    x.CheckBox69.Checked = True : x.RadioButton91.Checked = True
@@ -141,9 +141,9 @@ Public Class 过滤Tests
                 End Sub)
     End Sub
 
-    ' J63 in the default 特征 mode (ComboBox74's first item: the draw must be one of the condition's
+    ' The condition test in the default 特征 mode (ComboBox74's first item: the draw must be one of the condition's
     ' numbers; with 去重 compared as sorted distinct digits), over the last 3 draws.
-    <Fact> Public Sub J63条件检测_近三期()
+    <Fact> Public Sub 条件检测_近三期()
         界面.运行(Sub()
                     Dim f = 界面.主窗体()
                     f.TabControl2.SelectedTab = f.TabPage33
