@@ -155,15 +155,14 @@ Partial Public Class Form1
                         d3号码时.Add(s选择)
                     Next
                 End If
-                ' The loop runs one pass past the last draw. Every pass generates a fresh set, and
-                ' hits are only counted while k4 < Count. s大底 keeps whichever set the last pass
-                ' built.
+                ' One set is built per seed and measured against every draw. The loop runs one pass
+                ' past the last draw, and hits are only counted while k4 < Count.
+                缩水后备选 = 产生随机大底(缩水数组(0))
+                s大底 = Join(缩水后备选, ",")
                 For k4 As Integer = 0 To d3号码时.Count
                     If k4 < d3号码时.Count Then
                         s选择 = d3号码时(k4)
                     End If
-                    缩水后备选 = 产生随机大底(缩水数组(0))
-                    s大底 = Join(缩水后备选, ",")
                     If k4 < d3号码时.Count AndAlso 缩水后备选.Contains(s选择) Then '在大底里判断是否中了
                         i数1 += 1
                     End If
