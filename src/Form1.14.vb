@@ -16,8 +16,8 @@ Partial Public Class Form1
 
     Private Sub Button458_Click(sender As Object, e As EventArgs) Handles Button458.Click
         Dim 结果 As New StringBuilder
+        If TextBox141.Text = "" Then Exit Sub
         结果.AppendLine(TextBox141.Text)
-        If 结果.ToString = "" Then Exit Sub
         结果.AppendLine(StringResources.StringTable.GetString(66552) & dgv奖号(0, dgv奖号.RowCount - 1).Value.ToString & StringResources.StringTable.GetString(66560) & dgv奖号(1, dgv奖号.RowCount - 1).Value.ToString & StringResources.StringTable.GetString(65780))
         My.Computer.Clipboard.SetText(结果.ToString)
     End Sub

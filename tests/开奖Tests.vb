@@ -190,7 +190,13 @@ Public Class 开奖Tests
                     Dim f = 有计划的窗体()
                     f.Button458.PerformClick()
                     ' The labels around the draw are hidden strings ("").
-                    Assert.Equal(f.TextBox141.Text & Environment.NewLine & "202400223456" & Environment.NewLine, Clipboard.GetText)
+                    Dim 复制 = f.TextBox141.Text & Environment.NewLine & "202400223456" & Environment.NewLine
+                    Assert.Equal(复制, Clipboard.GetText)
+                    ' With no plan and no draws there is nothing to copy.
+                    f.TextBox141.Clear()
+                    f.dgv奖号.Rows.Clear()
+                    f.Button458.PerformClick()
+                    Assert.Equal(复制, Clipboard.GetText)
                 End Sub)
     End Sub
 
