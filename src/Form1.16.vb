@@ -196,7 +196,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
             粘贴大底数2 = 粘贴大底数2 + 1
-            临时1.Rows.Add("如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数2, ComboBox4.Text, Join(临时2, ","), 临时2.Length)
+            临时1.Rows.Add("如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数2, ComboBox4.Text, Join(临时2, " "), 临时2.Length)
         End If
         临时1 = Nothing
         TabControl2.SelectedTab = TabPage1
@@ -232,13 +232,13 @@ Partial Public Class Form1
             ' Contains compares whole array elements, so TextBox41 must equal a full code. Sets
             ' without it are marked "杀码" and shown in red.
             If 临时2.Contains(TextBox41.Text) Then
-                临时1.Rows.Add("如4浮345", "如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数, Join(临时2, ","), 临时2.Length, StringResources.StringTable.GetString(65044))
+                临时1.Rows.Add("如4浮345", "如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数, Join(临时2, " "), 临时2.Length, StringResources.StringTable.GetString(65044))
             Else
-                临时1.Rows.Add("如4浮345", "如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数, Join(临时2, ","), 临时2.Length, "杀码")
+                临时1.Rows.Add("如4浮345", "如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数, Join(临时2, " "), 临时2.Length, "杀码")
                 临时1.Rows(临时1.RowCount - 1).DefaultCellStyle.BackColor = Color.Red
             End If
         Else
-            临时1.Rows.Add("如4浮345", "如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数, Join(临时2, ","), 临时2.Length, "")
+            临时1.Rows.Add("如4浮345", "如4浮345", 临时1.RowCount + 1, "第" & 粘贴大底数, Join(临时2, " "), 临时2.Length, "")
         End If
         TabControl2.SelectedTab = TabPage3
         临时1 = Nothing
@@ -266,13 +266,13 @@ Partial Public Class Form1
             粘贴大底数 = 粘贴大底数 + 1
             If CheckBox226.Checked = True Then
                 If 临时2.Contains(TextBox41.Text) Then
-                    dgv交集工具.Rows.Add("如4浮345", "如4浮345", dgv交集工具.RowCount + 1, "第" & 粘贴大底数, Join(临时2, ","), 临时2.Length, StringResources.StringTable.GetString(65044))
+                    dgv交集工具.Rows.Add("如4浮345", "如4浮345", dgv交集工具.RowCount + 1, "第" & 粘贴大底数, Join(临时2, " "), 临时2.Length, StringResources.StringTable.GetString(65044))
                 Else
-                    dgv交集工具.Rows.Add("如4浮345", "如4浮345", dgv交集工具.RowCount + 1, "第" & 粘贴大底数, Join(临时2, ","), 临时2.Length, "杀码")
+                    dgv交集工具.Rows.Add("如4浮345", "如4浮345", dgv交集工具.RowCount + 1, "第" & 粘贴大底数, Join(临时2, " "), 临时2.Length, "杀码")
                     dgv交集工具.Rows(dgv交集工具.RowCount - 1).DefaultCellStyle.BackColor = Color.Red
                 End If
             Else
-                dgv交集工具.Rows.Add("如4浮345", "如4浮345", dgv交集工具.RowCount + 1, "第" & 粘贴大底数, Join(临时2, ","), 临时2.Length, "")
+                dgv交集工具.Rows.Add("如4浮345", "如4浮345", dgv交集工具.RowCount + 1, "第" & 粘贴大底数, Join(临时2, " "), 临时2.Length, "")
             End If
         Next
 

@@ -99,7 +99,10 @@ Public Class 结果Tests
                     f.Button116.PerformClick()
                     Assert.Same(f.TabPage3, f.TabControl2.SelectedTab)
                     Assert.Equal(1, f.dgv交集工具.RowCount)
-                    Assert.Equal({"如4浮345", "如4浮345", "1", "第1", "1234,5678", "2", ""}, 行(f.dgv交集工具, 0))
+                    Assert.Equal({"如4浮345", "如4浮345", "1", "第1", "1234 5678", "2", ""}, 行(f.dgv交集工具, 0))
+                    ' The row is marked, and the intersection splits its numbers on spaces.
+                    f.Button463.PerformClick()
+                    Assert.Equal("2", f.TextBox123.Text)
 
                     f.TabControl2.SelectedTab = f.TabPage1
                     f.dgv大底分割.Rows.Add("a", "b", "9999,1111", 2)
@@ -107,7 +110,7 @@ Public Class 结果Tests
                     f.Button144.PerformClick()
                     Assert.Same(f.TabPage3, f.TabControl2.SelectedTab)
                     Assert.Equal(2, f.dgv交集工具.RowCount)
-                    Assert.Equal({"如4浮345", "如4浮345", "2", "第2", "1111,9999", "2", ""}, 行(f.dgv交集工具, 1))
+                    Assert.Equal({"如4浮345", "如4浮345", "2", "第2", "1111 9999", "2", ""}, 行(f.dgv交集工具, 1))
                 End Sub)
     End Sub
 
